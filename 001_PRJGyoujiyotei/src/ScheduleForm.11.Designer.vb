@@ -1,0 +1,55 @@
+Partial Class ScheduleForm
+    Inherits ComControl.ComHimaFormC
+
+    Friend WithEvents txtDay31 As ComControl.ComEdit
+    Friend WithEvents txtDay30 As ComControl.ComEdit
+    Friend WithEvents txtDay29 As ComControl.ComEdit
+    Friend WithEvents txtDay28 As ComControl.ComEdit
+    Friend WithEvents txtDay27 As ComControl.ComEdit
+    Friend WithEvents txtDay26 As ComControl.ComEdit
+    Friend WithEvents txtDay25 As ComControl.ComEdit
+    Friend WithEvents txtDay24 As ComControl.ComEdit
+    Friend WithEvents txtDay23 As ComControl.ComEdit
+    Friend WithEvents txtDay22 As ComControl.ComEdit
+    Friend WithEvents txtDay21 As ComControl.ComEdit
+    Friend WithEvents txtDay20 As ComControl.ComEdit
+    Friend WithEvents txtDay19 As ComControl.ComEdit
+    Friend WithEvents txtDay18 As ComControl.ComEdit
+    Friend WithEvents txtDay17 As ComControl.ComEdit
+    Friend WithEvents txtDay16 As ComControl.ComEdit
+    Friend WithEvents txtDay15 As ComControl.ComEdit
+    Friend WithEvents txtDay14 As ComControl.ComEdit
+    Friend WithEvents txtDay13 As ComControl.ComEdit
+    Friend WithEvents txtDay12 As ComControl.ComEdit
+    Friend WithEvents txtDay11 As ComControl.ComEdit
+    Friend WithEvents txtDay10 As ComControl.ComEdit
+    Friend WithEvents txtDay9 As ComControl.ComEdit
+    Friend WithEvents txtDay8 As ComControl.ComEdit
+    Friend WithEvents txtDay7 As ComControl.ComEdit
+    Friend WithEvents txtDay6 As ComControl.ComEdit
+    Friend WithEvents txtDay5 As ComControl.ComEdit
+    Friend WithEvents txtDay4 As ComControl.ComEdit
+    Friend WithEvents txtDay3 As ComControl.ComEdit
+    Friend WithEvents txtDay2 As ComControl.ComEdit
+    Friend WithEvents txtDay1 As ComControl.ComEdit
+    Friend WithEvents lblWd31 As System.Windows.Forms.Label
+    Friend WithEvents lblDay31 As System.Windows.Forms.Label
+    Friend WithEvents lblWd30 As System.Windows.Forms.Label
+    Friend WithEvents lblDay30 As System.Windows.Forms.Label
+    Friend WithEvents lblWd29 As System.Windows.Forms.Label
+    Friend WithEvents lblDay29 As System.Windows.Forms.Label
+    Friend WithEvents lblWd28 As System.Windows.Forms.Label
+    Friend WithEvents lblDay28 As System.Windows.Forms.Label
+    Friend WithEvents lblWd27 As System.Windows.Forms.Label
+    Friend WithEvents lblDay27 As System.Windows.Forms.Label
+    Friend WithEvents lblWd26 As System.Windows.Forms.Label
+    Friend WithEvents lblDay26 As System.Windows.Forms.Label
+    Friend WithEvents lblWd25 As System.Windows.Forms.Label
+    Friend WithEvents lblDay25 As System.Windows.Forms.Label
+    Friend WithEvents lblWd24 As System.Windows.Forms.Label
+    Friend WithEvents lblDay24 As System.Windows.Forms.Label
+    Friend WithEvents lblWd23 As System.Windows.Forms.Label
+    Friend WithEvents lblDay23 As System.Windows.Forms.Label
+    Friend WithEvents lblWd22 As System.Windows.Forms.Label
+    Friend WithEvents lblDay22 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,86 @@
+Option Strict Off
+Option Explicit On
+
+Imports ComClass
+Imports ComLib
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class ScheduleForm
+    Inherits ComControl.ComHimaFormC
+
+    ''' <summary>
+    ''' Holds the designer's non-control components. It stays Nothing until one is added, so any
+    ''' code that releases it must check for Nothing first.
+    ''' </summary>
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents pnlDayC5_2 As System.Windows.Forms.Panel
+    Friend WithEvents pnlDayC2_3 As System.Windows.Forms.Panel
+    Friend WithEvents pnlDayC4_2 As System.Windows.Forms.Panel
+    Friend WithEvents pnlDayC3_2 As System.Windows.Forms.Panel
+    Friend WithEvents pnlDayC2_2 As System.Windows.Forms.Panel
+    Friend WithEvents pnlDayC6_6 As System.Windows.Forms.Panel
+    Friend WithEvents pnlDayC5_6 As System.Windows.Forms.Panel
+    Friend WithEvents pnlDayC4_6 As System.Windows.Forms.Panel
+    Friend WithEvents pnlDayC3_6 As System.Windows.Forms.Panel
+    Friend WithEvents pnlDayC2_6 As System.Windows.Forms.Panel
+    Friend WithEvents pnlDayC6_7 As System.Windows.Forms.Panel
+    Friend WithEvents pnlDayC5_7 As System.Windows.Forms.Panel
+    Friend WithEvents pnlDayC4_7 As System.Windows.Forms.Panel
+    Friend WithEvents pnlDayC3_7 As System.Windows.Forms.Panel
+    Friend WithEvents pnlDayC2_7 As System.Windows.Forms.Panel
+    Friend WithEvents cmbMonth As ComControl.ComHimaMonthCombo
+    ''' <summary>
+    ''' Context menu with cut, copy, paste, clear and an Excel paste entry. The existing comment on
+    ''' HtDbDateCal places it under menu control, keyed by month.
+    ''' </summary>
+    Friend WithEvents cmsMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents tsmCut As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmCopy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmPaste As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmClear As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmExcelPast As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pnlDayC5_1 As System.Windows.Forms.Panel
+    ''' <summary>
+    ''' Sub-panel for the registration method. The existing comment on _execMode records the method
+    ''' as 1 for closed and 2 for open.
+    ''' </summary>
+    Friend WithEvents subPnlOpen As ComControl.ComHimaSubPanel
+    ''' <summary>
+    ''' rdoClose corresponds to _execMode = 1 and rdoOpen to 2. These radio buttons and the field
+    ''' must be kept consistent.
+    ''' </summary>
+    Friend WithEvents rdoClose As ComControl.ComRadioButton
+    Friend WithEvents rdoOpen As ComControl.ComRadioButton
+
+    '初期処理完了フラグ
+    '初期表示月
+    '今月
+
+    'メニュー制御用に月単位のカレンダー内容をINデックスキーにもつテーブル
+    Private HtDbDateCal As Hashtable
+
+    '一覧で選択されている月のテーブル添え字
+    '一覧クリック時のクリック日
+    '一覧/カレンダー選択制御(0:一覧 1:カレンダー)
+    '週先頭日
+    '週終了日
+    'カレンダーの6週目のラベルが表示されているかを表す
+
+    '行事予定スタンダードのフォーム
+    Private F_CalendarYotei As F_CalendarYotei
+
+    '非選択月日付の色
+    '通常月日付の色
+    '土曜日付の色
+    '祝祭日の色
+    '非選択月日付の背景色
+    '通常月日付の背景色
+    '土曜日付の背景色
+    '祝祭日の背景色
+    '当日の背景色
+    '当日でかつ土曜日の場合の背景色
+    '当日でかつ祝祭日の場合の背景色
+
+    '行事の登録方法(1:クローズ 2:オープン)
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class usrCalendar
+    Inherits System.Windows.Forms.UserControl
+
+End Class
