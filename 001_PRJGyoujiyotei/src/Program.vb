@@ -1,0 +1,15 @@
+''' <summary>
+''' The start of the schedule screen. The school system's menu program that signed the teacher in
+''' and opened this screen is not here: this does its part. The teacher ID is the first
+''' argument (the school's first teacher when there is none).
+''' </summary>
+Module Program
+
+    <STAThread>
+    Sub Main(ByVal args() As String)
+        Application.EnableVisualStyles()
+        ComDB.DBGlobal.Login(If(args.Length > 0, args(0), ""))
+        Application.Run(New ScheduleForm With {.execMode = ComShare.GL.clsZaiko.ProcMode.MODE_INSERT})
+    End Sub
+
+End Module
