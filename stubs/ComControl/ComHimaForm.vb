@@ -149,7 +149,7 @@ Namespace ComControl
         Inherits ComHimaFormB
     End Class
 
-    ''' <summary>The maker's dialog base: a form with a coloured title strip.</summary>
+    ''' <summary>The maker's dialog base: a form with a coloured title strip drawn behind its controls.</summary>
     Public Class ComHimaSubForm
         Inherits Form
 
@@ -158,36 +158,35 @@ Namespace ComControl
             緑
         End Enum
 
-        Private ReadOnly lblTitle As New Label With {.Dock = DockStyle.Top, .Height = 34, .BackColor = Color.FromArgb(110, 90, 70), .ForeColor = Color.White, .TextAlign = ContentAlignment.MiddleLeft}
-        Private _TitleBackColor As タイトルカラー
+        Private _TitleString As String = ""
 
         Public Property IconImage As String
+        Public Property TitleBackColor As タイトルカラー
 
         Public Sub New()
             Me.FormBorderStyle = FormBorderStyle.FixedDialog
             Me.StartPosition = FormStartPosition.CenterParent
             Me.MaximizeBox = False
-            Me.Controls.Add(lblTitle)
         End Sub
 
         Public Property TitleString As String
             Get
-                Return lblTitle.Text
+                Return _TitleString
             End Get
             Set(ByVal value As String)
-                lblTitle.Text = value
+                _TitleString = value
+                Me.Invalidate()
             End Set
         End Property
 
-        Public Property TitleBackColor As タイトルカラー
-            Get
-                Return _TitleBackColor
-            End Get
-            Set(ByVal value As タイトルカラー)
-                _TitleBackColor = value
-                lblTitle.BackColor = If(value = タイトルカラー.緑, Color.FromArgb(90, 150, 90), Color.FromArgb(110, 90, 70))
-            End Set
-        End Property
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim strip As New Rectangle(0, 0, Me.ClientSize.Width, 34)
+            Using brush As New SolidBrush(If(TitleBackColor = タイトルカラー.緑, Color.FromArgb(90, 150, 90), Color.FromArgb(110, 90, 70)))
+                e.Graphics.FillRectangle(brush, strip)
+            End Using
+            TextRenderer.DrawText(e.Graphics, _TitleString, Me.Font, strip, Color.White, TextFormatFlags.VerticalCenter)
+        End Sub
     End Class
 
 End Namespace
