@@ -55,6 +55,32 @@ Public Module Screen
         Application.DoEvents()
     End Sub
 
+    Private _Failure As Exception
+
+    ''' <summary>Runs the action on the dialog of type T once it shows, while the test waits in
+    ''' ShowDialog. A failure closes the dialog and is thrown again by ThrowFailure.</summary>
+    Public Sub WhenShown(Of T As Form)(ByVal action As Action(Of T))
+        Dim handler As EventHandler = Nothing
+        handler = Sub(sender, e)
+                      Dim dialog As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                      If dialog Is Nothing Then Return
+                      RemoveHandler Application.Idle, handler
+                      Try
+                          action(dialog)
+                      Catch ex As Exception
+                          _Failure = ex
+                          dialog.Close()
+                      End Try
+                  End Sub
+        AddHandler Application.Idle, handler
+    End Sub
+
+    Public Sub ThrowFailure()
+        Dim failure As Exception = _Failure
+        _Failure = Nothing
+        If failure IsNot Nothing Then Throw failure
+    End Sub
+
     ''' <summary>The date of a month of the school year.</summary>
     Public Function MonthStart(ByVal month As Integer) As Date
         Return New Date(If(month < 4, ComShare.GL.clsGlobal.G_Nendo + 1, ComShare.GL.clsGlobal.G_Nendo), month, 1)
