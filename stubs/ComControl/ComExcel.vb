@@ -60,9 +60,10 @@ Namespace ComControl
             _Cell = cell
         End Sub
 
+        ''' <summary>Writes the value as text, as it is given (no date or number is read into it).</summary>
         Public WriteOnly Property Value As Object
             Set(ByVal v As Object)
-                _Cell.Value = v
+                _Cell.SetValue(Of String)(CStr(v))
             End Set
         End Property
 

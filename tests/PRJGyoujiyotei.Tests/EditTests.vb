@@ -9,10 +9,6 @@ Public Class EditTests
         NewSchool()
     End Sub
 
-    Private Shared Function DayDialog() As F_CalendarYotei
-        Return Application.OpenForms.OfType(Of F_CalendarYotei)().Single()
-    End Function
-
     <Test>
     Public Sub CalendarDayDialogWritesTextAndHolidayOnOkAndNothingOnCancel()
         Using form = OpenSchedule()
@@ -23,7 +19,7 @@ Public Class EditTests
             Loop
             Dim key As String = CellOf(form, day)
             Click(Find(Of ComControl.ComEdit)(form, "txtDayC" & key))
-            Dim dialog As F_CalendarYotei = DayDialog()
+            Dim dialog As F_CalendarYotei = DayDialog(form)
             Assert.That(dialog.Visible, [Is].True)
             Assert.That(dialog.lblDay.Text, Does.StartWith(day.ToString("M/d") & "("))
             Assert.That(dialog.chkHol.Checked, [Is].False)
@@ -40,7 +36,7 @@ Public Class EditTests
 
             ' The next click reuses the dialog; Cancel leaves the day as it is.
             Click(Find(Of ComControl.ComEdit)(form, "txtDayC" & key))
-            Assert.That(DayDialog(), [Is].SameAs(dialog))
+            Assert.That(DayDialog(form), [Is].SameAs(dialog))
             Assert.That(dialog.chkHol.Checked, [Is].True)
             dialog.txtYotei.Text = "取り消す"
             dialog.chkHol.Checked = False

@@ -55,6 +55,11 @@ Public Module Screen
         Application.DoEvents()
     End Sub
 
+    ''' <summary>The day dialog (F_CalendarYotei) of a schedule screen.</summary>
+    Public Function DayDialog(ByVal form As ScheduleForm) As F_CalendarYotei
+        Return Application.OpenForms.OfType(Of F_CalendarYotei)().Single(Function(f) f.Owner Is form)
+    End Function
+
     Private _Failure As Exception
 
     ''' <summary>Runs the action on the dialog of type T once it shows, while the test waits in
