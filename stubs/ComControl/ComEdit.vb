@@ -19,9 +19,10 @@ Namespace ComControl
             テンキー全角
         End Enum
 
+        Private _ShowContextMenu As Boolean = True
+
         Public Property ActiveBackColor As Color
         Public Property NoChangeBackColor As Boolean
-        Public Property ShowContextMenu As Boolean = True
         Public Property DisabledForeColor As Color
         Public Property Ellipsis As EllipsisMode
         Public Property EnableFromExcel As Boolean
@@ -38,6 +39,17 @@ Namespace ComControl
         Public Property TextMargins As Margins
         Public Property WordWrapEx As Boolean
         Public Property WrapMode As WrapMode
+
+        ''' <summary>False leaves out the text box's own menu (a ContextMenuStrip set on it still shows).</summary>
+        Public Property ShowContextMenu As Boolean
+            Get
+                Return _ShowContextMenu
+            End Get
+            Set(ByVal value As Boolean)
+                _ShowContextMenu = value
+                If Not value Then Me.ContextMenu = Nothing
+            End Set
+        End Property
 
         Public Sub SetValue(ByVal value As String)
             Me.Text = value
