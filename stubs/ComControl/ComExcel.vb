@@ -1,6 +1,6 @@
 ' Stand-in for ComControl.ComExcel, the maker's wrapper of the ExcelCreator component: opens a
-' workbook, writes cell values and fill colours on the chosen sheet and saves it, handing on
-' to ClosedXML.
+' workbook, copies sheets, writes cell values, merges and fill colours on the chosen sheet and
+' saves it, handing on to ClosedXML.
 
 Imports ClosedXML.Excel
 
@@ -40,6 +40,16 @@ Namespace ComControl
                 _Sheet.Name = value
             End Set
         End Property
+
+        ''' <summary>Adds a copy of a sheet (counted from 0) after the last sheet.</summary>
+        Public Sub CopySheet(ByVal SheetNo As Integer)
+            _Book.Worksheet(SheetNo + 1).CopyTo("Sheet" & (_Book.Worksheets.Count + 1))
+        End Sub
+
+        ''' <summary>Merges the cells of a range ("A7:A9") of the chosen sheet.</summary>
+        Public Sub CellMerge(ByVal address As String)
+            _Sheet.Range(address).Merge()
+        End Sub
 
         Public Function Cell(ByVal address As String) As ExcelCell
             Return New ExcelCell(_Sheet.Cell(address))
