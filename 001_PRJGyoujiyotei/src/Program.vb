@@ -8,7 +8,7 @@ Module Program
     <STAThread>
     Sub Main(ByVal args() As String)
         Application.EnableVisualStyles()
-        ComDB.DBGlobal.Login(If(args.Length > 0, args(0), ""))
+        If Not ComDB.DBGlobal.Login(If(args.Length > 0, args(0), "")) Then Return
         Application.Run(New ScheduleForm With {.execMode = ComShare.GL.clsZaiko.ProcMode.MODE_INSERT})
     End Sub
 

@@ -14,7 +14,7 @@ namespace PRJ_JisuIchiran
         static void Main(string[] args)
         {
             Application.EnableVisualStyles();
-            ComDB.DBGlobal.Login(args.Length > 0 ? args[0] : "");
+            if (!ComDB.DBGlobal.Login(args.Length > 0 ? args[0] : "")) return;
             Application.Run(new F_JisuHyo());
         }
     }

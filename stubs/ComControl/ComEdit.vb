@@ -1,5 +1,6 @@
 ' Stand-in for ComControl.ComEdit, the maker's text box (an InputMan edit underneath): a plain
-' TextBox that accepts the designer's settings. SetValue writes the text.
+' TextBox that accepts the designer's settings. SetValue writes the text. With LengthAsByte,
+' MaxLength counts Shift_JIS bytes: text typed or pasted past it is cut.
 Imports GrapeCity.Win.Input.Interop
 
 Namespace ComControl
@@ -53,6 +54,17 @@ Namespace ComControl
 
         Public Sub SetValue(ByVal value As String)
             Me.Text = value
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
+            Dim cut As String = If(LengthAsByte, ComShare.clsUtil.LeftB(Me.Text, Me.MaxLength), Me.Text)
+            If cut <> Me.Text Then
+                ' Setting the text raises this again, with the cut text.
+                Me.Text = cut
+                Me.SelectionStart = cut.Length
+                Return
+            End If
+            MyBase.OnTextChanged(e)
         End Sub
 
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit

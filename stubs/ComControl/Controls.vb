@@ -45,6 +45,18 @@ Namespace ComControl
         Public Property FirstBrank As Boolean
         Public Property MoveType As 遷移タイプ
         Public Property Value As String
+
+        Public Sub New()
+            Me.DrawMode = DrawMode.OwnerDrawFixed
+        End Sub
+
+        ''' <summary>Draws each row's text itself, as the maker's combo does (a plain one under Mono
+        ''' leaves rows lower than the font blank).</summary>
+        Protected Overrides Sub OnDrawItem(ByVal e As DrawItemEventArgs)
+            e.DrawBackground()
+            If e.Index >= 0 Then TextRenderer.DrawText(e.Graphics, Me.GetItemText(Me.Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.SingleLine Or TextFormatFlags.VerticalCenter)
+            MyBase.OnDrawItem(e)
+        End Sub
     End Class
 
     ''' <summary>A panel with its title drawn across the top.</summary>

@@ -13,8 +13,9 @@ Namespace ComDB
         Public Shared C_CL As ComClass.CL
         Public Shared C_TCN As ComTeacher.TCN
 
-        ''' <summary>Signs a teacher in (the school's first teacher when TeacherId is empty).</summary>
-        Public Shared Sub Login(ByVal TeacherId As String)
+        ''' <summary>Signs a teacher in (the school's first teacher when TeacherId is empty). A teacher
+        ''' the school does not have is refused with a message: False.</summary>
+        Public Shared Function Login(ByVal TeacherId As String) As Boolean
             If Not IO.File.Exists(Path.P_DB) Then CreateSchool(Path.P_DB)
             ' The school year runs April to March: January to March belong to the year before.
             clsGlobal.G_Nendo = Now.AddMonths(-3).Year
@@ -25,6 +26,10 @@ Namespace ComDB
             G_DB.Connect(Path.P_DB, False)
             Try
                 If TeacherId = "" Then TeacherId = G_DB.Fill("SELECT MIN(TeacherId) FROM M_SENSEI").Rows(0)(0).ToString()
+                If G_DB.FillParam("SELECT TeacherId FROM M_SENSEI WHERE TeacherId = @p0", TeacherId).Rows.Count = 0 Then
+                    ComShare.MS.clsMsg.ShowMessage(Nothing, ComShare.MS.clsMsg.メッセージID.警告6, "教員ID " & TeacherId)
+                    Return False
+                End If
                 G_TC = New ComTeacher.TC(G_DB, TeacherId)
                 G_SY = New ComSys.SY(G_DB)
                 clsGlobal.G_TeacherId = TeacherId
@@ -44,7 +49,8 @@ Namespace ComDB
             Finally
                 G_DB.DisConnect(True)
             End Try
-        End Sub
+            Return True
+        End Function
 
         Private Shared Sub CreateSchool(ByVal dbPath As String)
             Dim db As New ComLib.DB.clsDB

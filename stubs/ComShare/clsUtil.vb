@@ -62,6 +62,8 @@ Namespace ComShare
 
         Private Shared Function ShowFileDialog(ByVal owner As IWin32Window, ByVal dlg As FileDialog) As String
             If QueuedPaths.Count > 0 Then Return QueuedPaths.Dequeue()
+            ' Where a user keeps documents, not the program's folder with its templates.
+            dlg.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
             If dlg.ShowDialog(owner) <> DialogResult.OK Then Return ""
             Return dlg.FileName
         End Function
