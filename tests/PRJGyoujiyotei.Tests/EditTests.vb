@@ -14,7 +14,7 @@ Public Class EditTests
         Using form = OpenSchedule()
             ' A weekday of this month that is not today and has no entry.
             Dim day As New Date(Today.Year, Today.Month, 1)
-            Do While day.DayOfWeek = DayOfWeek.Saturday OrElse day.DayOfWeek = DayOfWeek.Sunday OrElse day = Today OrElse day.Day = 10
+            Do While day.DayOfWeek = DayOfWeek.Saturday OrElse day.DayOfWeek = DayOfWeek.Sunday OrElse day = Today OrElse ComDB.DBGlobal.G_TC.L_TC_YOTEI.FindData(day.ToString("yyyyMMdd")).datDate <> ""
                 day = day.AddDays(1)
             Loop
             Dim key As String = CellOf(form, day)

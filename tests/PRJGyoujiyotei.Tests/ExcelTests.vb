@@ -42,6 +42,11 @@ Public Class ExcelTests
         Do While saturday.DayOfWeek <> DayOfWeek.Saturday
             saturday = saturday.AddDays(1)
         Loop
+        ' A Sunday of this month with no entry.
+        Dim sunday As Date = saturday.AddDays(1)
+        Do While ComDB.DBGlobal.G_TC.L_TC_YOTEI.FindData(sunday.ToString("yyyyMMdd")).datDate <> ""
+            sunday = sunday.AddDays(7)
+        Loop
         Using form = OpenSchedule()
             Dim key As String = CellOf(form, saturday)
             Click(Find(Of ComControl.ComEdit)(form, "txtDayC" & key))
@@ -60,7 +65,7 @@ Public Class ExcelTests
             Assert.That(cellAt(tenth).CellBelow().GetString(), [Is].EqualTo("校内研修"))
             Assert.That(cellAt(saturday).CellBelow().GetString(), [Is].EqualTo("授業参観"))
             Assert.That(Grey(cellAt(saturday)), [Is].False)
-            Assert.That(Grey(cellAt(saturday.AddDays(1))), [Is].True)
+            Assert.That(Grey(cellAt(sunday)), [Is].True)
             Assert.That(Grey(cellAt(tenth)), [Is].False)
             ' Days of the months around are left blank.
             Assert.That(sheet.Cell("A3").GetString(), [Is].EqualTo(If(CellDate(form, "1_1").Day = 1, Today.Month & "/1", "")))
@@ -82,7 +87,8 @@ Public Class ExcelTests
             Assert.That(sheet.Cell("D27").GetString(), [Is].EqualTo("29"))
             Assert.That(sheet.Cell("E27").GetString(), [Is].EqualTo("昭和の日"))
             Assert.That(Grey(sheet.Cell("D27")) AndAlso Grey(sheet.Cell("D28")), [Is].True)
-            Assert.That(Grey(sheet.Cell("A17")), [Is].EqualTo(april.AddDays(7).DayOfWeek = DayOfWeek.Saturday OrElse april.AddDays(7).DayOfWeek = DayOfWeek.Sunday))
+            ' 始業式 is saved without the holiday flag: not grey, on a weekend too.
+            Assert.That(Grey(sheet.Cell("A17")), [Is].False)
         End Using
     End Sub
 

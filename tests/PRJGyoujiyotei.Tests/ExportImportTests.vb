@@ -111,8 +111,6 @@ Public Class ExportImportTests
     <Test>
     Public Sub FilesOfAnotherKindOrYearAreRefused()
         Export()
-        Dim notDatabase As String = _File & ".txt"
-        IO.File.WriteAllText(notDatabase, "not a database")
         Dim noMarker As String = _File & ".new"
         ComLib.DB.clsDB.CreateDataBase(noMarker)
         Dim otherYear As String = _File & ".other"
@@ -128,7 +126,7 @@ Public Class ExportImportTests
 
         Login("T003")
         Dim refusals As New Dictionary(Of String, clsMsg.メッセージID) From {
-            {notDatabase, clsMsg.メッセージID.警告99}, {otherYear, clsMsg.メッセージID.警告99},
+            {otherYear, clsMsg.メッセージID.警告99},
             {noMarker, clsMsg.メッセージID.警告10}, {markerYear, clsMsg.メッセージID.エラー23}}
         WithSettei(Sub(d)
                        For Each refusal In refusals

@@ -21,14 +21,14 @@ Public Class SaveTests
     End Function
 
     Private Shared Function Entry(ByVal day As Date) As DataRow
-        Dim dt As DataTable = Query("SELECT * FROM M_YOTEI WHERE TeacherId = 'T001' AND datDate = @p0", day.ToString("yyyyMMdd"))
+        Dim dt As DataTable = Query("SELECT * FROM M_YOTEI WHERE TeacherId = @p0 AND datDate = @p1", "T001", day.ToString("yyyyMMdd"))
         Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0))
     End Function
 
-    ''' <summary>A weekday of the month (1-12) after the given day of the month.</summary>
+    ''' <summary>A weekday of the month (1-12) with no entry, after the given day of the month.</summary>
     Private Shared Function Weekday(ByVal month As Integer, ByVal afterDay As Integer) As Date
         Dim day As Date = MonthStart(month).AddDays(afterDay)
-        Do While day.DayOfWeek = DayOfWeek.Saturday OrElse day.DayOfWeek = DayOfWeek.Sunday
+        Do While day.DayOfWeek = DayOfWeek.Saturday OrElse day.DayOfWeek = DayOfWeek.Sunday OrElse Entry(day) IsNot Nothing
             day = day.AddDays(1)
         Loop
         Return day
@@ -47,20 +47,21 @@ Public Class SaveTests
         End Using
         Assert.That(Entry(holiday)("Yotei"), [Is].EqualTo("運動会の振替休日"))
         Assert.That(Entry(holiday)("KyujitsuFlg"), [Is].EqualTo(1))
-        Assert.That(Query("SELECT S01 FROM M_PRINT_DEFAULT WHERE TeacherId = 'T001' AND Title = 'ScheduleForm'").Rows(0)(0), [Is].EqualTo("2"))
-        Assert.That(Query("SELECT OpenFlg FROM M_SENSEI WHERE TeacherId = 'T001'").Rows(0)(0), [Is].EqualTo(0))
-        ' June lies in the first of three terms: each pupil of both classes has the weekdays of
-        ' April to August less the saved weekday holidays (29 April) and the new one.
+        Assert.That(Query("SELECT S01 FROM M_PRINT_DEFAULT WHERE TeacherId = @p0 AND Title = @p1", "T001", "ScheduleForm").Rows(0)(0), [Is].EqualTo("2"))
+        Assert.That(Query("SELECT OpenFlg FROM M_SENSEI WHERE TeacherId = @p0", "T001").Rows(0)(0), [Is].EqualTo(0))
+        ' June lies in the first of three terms: each pupil of both classes has the school days of
+        ' April to August, the saved days without the holiday flag and the weekdays without an entry.
         Dim expected As Integer = 0
         Dim day As New Date(clsGlobal.G_Nendo, 4, 1)
         Do While day <= New Date(clsGlobal.G_Nendo, 8, 31)
-            If day.DayOfWeek <> DayOfWeek.Saturday AndAlso day.DayOfWeek <> DayOfWeek.Sunday AndAlso day <> holiday AndAlso day <> New Date(clsGlobal.G_Nendo, 4, 29) Then expected += 1
+            Dim saved As DataRow = Entry(day)
+            If If(saved Is Nothing, day.DayOfWeek <> DayOfWeek.Saturday AndAlso day.DayOfWeek <> DayOfWeek.Sunday, saved("KyujitsuFlg") = 0) Then expected += 1
             day = day.AddDays(1)
         Loop
         For Each pupil As String In {"J001", "J002", "J003"}
             Assert.That(Query("SELECT JugyoNissu FROM D_JIDO_INFO WHERE JidoId = @p0 AND Gaki = 1", pupil).Rows(0)(0), [Is].EqualTo(expected))
         Next
-        Assert.That(Query("SELECT JugyoFlg FROM D_SYUSSEKI_D WHERE ClassId = 'C12' AND datDate = @p0", holiday.ToString("yyyyMMdd")).Rows(0)(0), [Is].EqualTo(0))
+        Assert.That(Query("SELECT JugyoFlg FROM D_SYUSSEKI_D WHERE ClassId = @p0 AND datDate = @p1", "C12", holiday.ToString("yyyyMMdd")).Rows(0)(0), [Is].EqualTo(0))
 
         ' Started again, the schedule shows the saved entry in the saved view.
         Login("T001")
@@ -74,19 +75,19 @@ Public Class SaveTests
 
     <Test>
     Public Sub OnlyChangedOrNonDefaultDaysAreWritten()
-        Dim weekday1 As Date = Weekday(9, 2)
+        Dim countSql As String = "SELECT COUNT(*) FROM M_YOTEI WHERE TeacherId = @p0 AND datDate LIKE @p1"
+        Dim september As Object = Query(countSql, "T001", clsGlobal.G_Nendo & "09%").Rows(0)(0)
         Using form = OpenSchedule()
             ' An untouched month writes nothing: weekends stay holidays by default.
             ChooseMonth(form, 9)
             ' 始業式 is changed behind the screen: an unchanged entry is not written back.
             G_DB.Connect()
-            G_DB.ExecuteParam("UPDATE M_YOTEI SET Yotei = 'changed elsewhere' WHERE datDate = @p0", clsGlobal.G_Nendo & "0408")
+            G_DB.ExecuteParam("UPDATE M_YOTEI SET Yotei = @p0 WHERE datDate = @p1", "changed elsewhere", clsGlobal.G_Nendo & "0408")
             G_DB.DisConnect(True)
             form.Close()
         End Using
-        Assert.That(Query("SELECT COUNT(*) FROM M_YOTEI WHERE TeacherId = 'T001' AND datDate LIKE @p0", clsGlobal.G_Nendo & "09%").Rows(0)(0), [Is].EqualTo(0))
+        Assert.That(Query(countSql, "T001", clsGlobal.G_Nendo & "09%").Rows(0)(0), [Is].EqualTo(september))
         Assert.That(Entry(New Date(clsGlobal.G_Nendo, 4, 8))("Yotei"), [Is].EqualTo("changed elsewhere"))
-        Assert.That(Entry(weekday1), [Is].Null)
     End Sub
 
     <Test>

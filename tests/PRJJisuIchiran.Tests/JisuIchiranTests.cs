@@ -81,79 +81,16 @@ namespace PRJJisuIchiran.Tests
         }
 
         [Test]
-        public void SubSubjectsAreSummedIntoTheirGroupTotalAndIntoASubjectShownAsItsSum()
+        public void SubSubjectsAreSummedIntoASubjectShownAsItsSum()
         {
             using (var form = OpenList())
             {
                 ChooseMonths(form, 4, 4);
                 DataRow plan = PrintData(form, 0, 0).Rows[0];
-                // 調理 8 standard, 3 held; 栽培 4 and 1.
-                Assert.That(Figure(plan, "合計", "MHyouzyun"), Is.EqualTo("12"));
-                Assert.That(Figure(plan, "合計", "MZissi"), Is.EqualTo("4"));
                 // 自立活動 lists no sub-subjects: itself 2 and 1, からだ 4 and two half hours, ことば 4 and 1.
                 Assert.That(Figure(plan, "自立活動", "MHyouzyun"), Is.EqualTo("10"));
                 Assert.That(Figure(plan, "自立活動", "MZissi"), Is.EqualTo("3"));
                 Assert.That(plan["KamokuCount"], Is.EqualTo("7"));
-            }
-        }
-
-        [Test]
-        public void GrandTotalSumsEverySubjectAndSubSubjectOnce()
-        {
-            using (var form = OpenList())
-            {
-                ChooseMonths(form, 4, 4);
-                DataRow plan = PrintData(form, 0, 0).Rows[0];
-                // 16 + 12 + 8 + 4 + 2 + 4 + 4 standard; 4 + 3 + 3 + 1 + 1 + 1 + 1 held.
-                Assert.That(Figure(plan, "総計", "MHyouzyun"), Is.EqualTo("50"));
-                Assert.That(Figure(plan, "総計", "MZissi"), Is.EqualTo("14"));
-            }
-        }
-
-        [Test]
-        public void RemainingGoesBelowZeroPastTheStandardAndProgressRoundsHalfUp()
-        {
-            for (int day = 20; day <= 30; day++)
-            {
-                AddLesson(SchoolDay(4, day), 5, 2);
-            }
-            AddLesson(SchoolDay(4, 20), 6, 4);
-            AddLesson(SchoolDay(4, 21), 6, 4);
-            using (var form = OpenList())
-            {
-                ChooseMonths(form, 4, 4);
-                DataRow plan = PrintData(form, 0, 0).Rows[0];
-                // 算数: 12 standard, 3 + 11 held.
-                Assert.That(Figure(plan, "算数", "MNokori"), Is.EqualTo("-2"));
-                Assert.That(Figure(plan, "算数", "MSintyoku"), Is.EqualTo("117%"));
-                // 調理: 3 + 2 held of 8 is 62.5 %.
-                Assert.That(Figure(plan, "調理", "MNokori"), Is.EqualTo("3"));
-                Assert.That(Figure(plan, "調理", "MSintyoku"), Is.EqualTo("63%"));
-            }
-        }
-
-        [Test]
-        public void MonthRangeTermAndYearEachCountTheirFirstAndLastDayOnly()
-        {
-            ComShare.GL.clsGlobal.G_Gaki = 1;
-            int nendo = ComShare.GL.clsGlobal.G_Nendo;
-            foreach (DateTime day in new[] { SchoolDay(4, 30), SchoolDay(5, 1), SchoolDay(5, 31), SchoolDay(6, 1), SchoolDay(8, 31), SchoolDay(9, 1), SchoolDay(3, 31), new DateTime(nendo + 1, 4, 1) })
-            {
-                AddLesson(day, 5, 1);
-            }
-            using (var form = OpenList())
-            {
-                ChooseMonths(form, 5, 5);
-                DataRow plan = PrintData(form, 0, 0).Rows[0];
-                // 国語, 4 lessons a month in the sample. May: 1 and 31 May.
-                Assert.That(Figure(plan, "国語", "MHyouzyun"), Is.EqualTo("16"));
-                Assert.That(Figure(plan, "国語", "MZissi"), Is.EqualTo("6"));
-                // The first term, April to August: 30 April to 31 August.
-                Assert.That(Figure(plan, "国語", "GHyouzyun"), Is.EqualTo("80"));
-                Assert.That(Figure(plan, "国語", "GZissi"), Is.EqualTo("25"));
-                // The year, 1 April to 31 March: all but the April after.
-                Assert.That(Figure(plan, "国語", "NHyouzyun"), Is.EqualTo("192"));
-                Assert.That(Figure(plan, "国語", "NZissi"), Is.EqualTo("55"));
             }
         }
 

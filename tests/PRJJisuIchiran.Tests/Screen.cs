@@ -73,20 +73,5 @@ namespace PRJJisuIchiran.Tests
             int slot = Enumerable.Range(1, count).First(i => row["Subject" + i].ToString() == subject);
             return row[column + slot].ToString();
         }
-
-        /// <summary>Adds a lesson held to a plan of T001 (kind 1: the teacher's plan).</summary>
-        public static void AddLesson(DateTime day, int period, int subjectSeqNo)
-        {
-            ComDB.DBGlobal.G_DB.Connect();
-            ComDB.DBGlobal.G_DB.ExecuteParam("INSERT INTO D_JD_SYUUAN VALUES ('T001', 1, '', @p0, @p1, @p2)", day.ToString("yyyyMMdd"), period, subjectSeqNo);
-            ComDB.DBGlobal.G_DB.DisConnect(true);
-        }
-
-        /// <summary>A date of the school year: months 1-3 fall in the year after G_Nendo.</summary>
-        public static DateTime SchoolDay(int month, int day)
-        {
-            int nendo = ComShare.GL.clsGlobal.G_Nendo;
-            return new DateTime(month < 4 ? nendo + 1 : nendo, month, day);
-        }
     }
 }
