@@ -242,7 +242,7 @@ Public Class CalenderSpread
                     Me.ActiveSheet.Cells(r, c).Tag = dtm
 
                     If G_TeacherKbn.ToString() = InputCharTypeExtend.ToID(clsCst.先生区分.事務) Then
-                        Me.ActiveSheet.Cells(r + 1, c).Tag = F_Gyoujiyotei.ZENKO_YOTEI.Item(dtm.ToString("yyyyMMdd"))
+                        Me.ActiveSheet.Cells(r + 1, c).Tag = F_Gyoujiyotei.ZENKO_YOTEI.Pickup(dtm.ToString("yyyyMMdd"))
                     Else
                         ' Days are keyed as yyyyMMdd, e.g. 21 Oct 2014 gives "20141021".
                         wkYotei = .L_TC_YOTEI.FindData(dtm.ToString("yyyyMMdd"))
@@ -412,7 +412,7 @@ Public Class CalenderSpread
                 If G_TeacherKbn.ToString() = InputCharTypeExtend.ToID(clsCst.先生区分.事務) Then
                     '全校予定
                     Dim wkData1 As LIST_TC_ZENKO_YOTEI = DirectCast(Me.ActiveSheet.Cells(r, c).Tag, LIST_TC_ZENKO_YOTEI)
-                    ' Days with no school-wide entry are skipped.
+                    ' A cell without a school-wide list is skipped.
                     If wkData1 Is Nothing Then Continue For
                     wkData1.Update(DB)
                 Else

@@ -186,8 +186,8 @@ Public Class F_Settei
             ' G_DB is the copy source and DB is the new file that receives the rows.
             DB.Connect(savePath, False)
             ' The marker table and the copied rows are committed together. On failure the
-            ' transaction is rolled back, the new file is deleted so no half-written export is
-            ' left, and the error is rethrown.
+            ' transaction is rolled back, the new file is closed and deleted so no half-written
+            ' export is left, and the error is rethrown.
             DB.BeginTransaction()
 
             'テーブル作成
@@ -199,6 +199,7 @@ Public Class F_Settei
             DB.Commit()
         Catch ex As Exception
             DB.RollBack()
+            DB.DisConnect(True)
 
             If System.IO.File.Exists(savePath) = True Then
                 System.IO.File.Delete(savePath)
@@ -270,12 +271,17 @@ Public Class F_Settei
         If String.IsNullOrEmpty(stTarget.TeacherId) Then
             DB_Lst = New ComLib.DB.clsDB
             DB_Lst.Connect(path, False)
-            If CheckImportDB(DB_Lst) = False Then
-                DB_Lst.DisConnect(True)
-                Return False
-            End If
+            Try
+                If CheckImportDB(DB_Lst) = False Then
+                    DB_Lst.DisConnect(True)
+                    Return False
+                End If
 
-            P_List_TC_YOTEI = New ComTeacher.LIST_TC_YOTEI(DB_Lst, String.Empty)
+                P_List_TC_YOTEI = New ComTeacher.LIST_TC_YOTEI(DB_Lst, String.Empty)
+            Catch
+                DB_Lst.DisConnect(True)
+                Throw
+            End Try
         Else
             ' With both P_LanDBFlg and G_LocalCopyMode set, another teacher's schedule is read
             ' from P_ORIGINALDB through its own connection instead of G_DB.
@@ -321,6 +327,10 @@ Public Class F_Settei
 
         Catch ex As Exception
             ComDB.DBGlobal.G_DB.RollBack()
+            ' Nothing was saved: the list is read again as it was saved before the dialog opened,
+            ' and the error is rethrown.
+            ComDB.DBGlobal.G_TC.L_TC_YOTEI = New ComTeacher.LIST_TC_YOTEI(ComDB.DBGlobal.G_DB, ComShare.GL.clsGlobal.G_TeacherId)
+            Throw
         Finally
             ComDB.DBGlobal.G_DB.DisConnect(True)
             ' DB_Lst is the same object as G_DB when another teacher's schedule was read from

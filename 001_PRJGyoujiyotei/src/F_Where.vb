@@ -237,6 +237,7 @@ Public Class F_Where
             frmViewer.ShowDialog(rep)
             rep.Dispose()
             rep = Nothing
+            frmViewer.Dispose()
 
         Else
 

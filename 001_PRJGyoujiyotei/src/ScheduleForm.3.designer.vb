@@ -635,7 +635,7 @@ Partial Class ScheduleForm
         Me.txtDayC1_2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(80, Byte), Integer), CType(CType(80, Byte), Integer), CType(CType(80, Byte), Integer))
         Me.txtDayC1_2.GridLine = New GrapeCity.Win.Input.Interop.Line(GrapeCity.Win.Input.Interop.LineStyle.GM_LINESTYLE_NONE, System.Drawing.Color.Black)
         Me.txtDayC1_2.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtDayC1_2.Location = New System.Drawing.Point(1, 13)
+        Me.txtDayC1_2.Location = New System.Drawing.Point(1, 21)
         Me.txtDayC1_2.MaxLength = 2000
         Me.txtDayC1_2.MoveType = ComControl.ComEdit.遷移タイプ.Ver1
         Me.txtDayC1_2.Multiline = True
@@ -781,7 +781,7 @@ Partial Class ScheduleForm
         Me.txtDayC2_1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(80, Byte), Integer), CType(CType(80, Byte), Integer), CType(CType(80, Byte), Integer))
         Me.txtDayC2_1.GridLine = New GrapeCity.Win.Input.Interop.Line(GrapeCity.Win.Input.Interop.LineStyle.GM_LINESTYLE_NONE, System.Drawing.Color.Black)
         Me.txtDayC2_1.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtDayC2_1.Location = New System.Drawing.Point(1, 13)
+        Me.txtDayC2_1.Location = New System.Drawing.Point(1, 21)
         Me.txtDayC2_1.MaxLength = 2000
         Me.txtDayC2_1.MoveType = ComControl.ComEdit.遷移タイプ.Ver1
         Me.txtDayC2_1.Multiline = True

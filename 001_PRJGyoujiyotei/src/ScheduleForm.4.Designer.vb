@@ -75,7 +75,7 @@ Partial Class ScheduleForm
         Me.txtDayC1_1.Font = New System.Drawing.Font("ＭＳ ゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtDayC1_1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(80, Byte), Integer), CType(CType(80, Byte), Integer), CType(CType(80, Byte), Integer))
         Me.txtDayC1_1.GridLine = New GrapeCity.Win.Input.Interop.Line(GrapeCity.Win.Input.Interop.LineStyle.None, System.Drawing.Color.Black)
-        Me.txtDayC1_1.Location = New System.Drawing.Point(1, 11)
+        Me.txtDayC1_1.Location = New System.Drawing.Point(1, 21)
         Me.txtDayC1_1.MaxLength = 2000
         Me.txtDayC1_1.MoveType = ComControl.ComEdit.遷移タイプ.無し
         Me.txtDayC1_1.Multiline = True

@@ -466,8 +466,8 @@ Partial Public Class ScheduleForm
             End Select
 
         Catch ex As Exception
-            ' Any exception ends the handler without a message, and Finally still clears _LoadFlg.
-            Return
+            ' Any exception is rethrown, and Finally still clears _LoadFlg.
+            Throw
         Finally
             _LoadFlg = False
         End Try

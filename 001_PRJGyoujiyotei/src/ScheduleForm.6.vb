@@ -208,8 +208,9 @@ Partial Public Class ScheduleForm
     ''' 消去メニュー押下時
     ''' </summary>
     Private Sub tsmClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmClear.Click
-        ' Relies on _intDay from the preceding right-click. With 0, no control named txtDay0
-        ' exists, and indexing the empty Find result throws.
+        ' Relies on _intDay from the preceding right-click. With 0 no day is chosen (the menu was
+        ' opened again from the keyboard), and nothing is cleared.
+        If _intDay = 0 Then Exit Sub
         Dim txtDay As ComControl.ComEdit = CType(pnlList.Controls.Find("txtDay" & _intDay.ToString, True)(0), ComControl.ComEdit)
 
         txtDay.Text = ""
@@ -245,14 +246,15 @@ Partial Public Class ScheduleForm
         End If
 
         ' The paste starts at the right-clicked day, and each further line goes to the next day.
+        ' With _intDay at 0 no day is chosen, and nothing is pasted.
+        If _intDay = 0 Then Exit Sub
         iCnt = _intDay
 
         For Each strWkTxt In lstWkTxt
             '50byteまで
             strWkTxt = clsUtil.LeftB(strWkTxt, 50)
 
-            ' Lines past day 31 stop the paste. With _intDay at 0, the first line falls into Case
-            ' Else and nothing is written.
+            ' Lines past day 31 stop the paste.
             Select Case iCnt
                 Case 1
                     txtDay1.Text = strWkTxt

@@ -27,6 +27,11 @@ Public Class YoteiListSpread
     Private _BorderRow As Integer = -1
 
     ''' <summary>
+    ''' The last right-click menu; it is disposed when the next one is made.
+    ''' </summary>
+    Private _メニュー As ContextMenuStrip
+
+    ''' <summary>
     ''' 初期化する
     ''' </summary>
     ''' <remarks></remarks>
@@ -414,7 +419,9 @@ Public Class YoteiListSpread
             Me.ActiveSheet.SetActiveCell(objRange.Row, 3)
 
             If e.Button = Windows.Forms.MouseButtons.Right Then
+                If _メニュー IsNot Nothing Then _メニュー.Dispose()
                 Dim メニュー As New ContextMenuStrip
+                _メニュー = メニュー
                 Dim EXCELからの貼り付け As New ToolStripMenuItem
 
                 EXCELからの貼り付け.Text = "EXCELからの貼り付け"

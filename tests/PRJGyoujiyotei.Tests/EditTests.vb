@@ -63,6 +63,12 @@ Public Class EditTests
             Assert.That(form.txtDay20.ContextMenuStrip, [Is].SameAs(form.cmsMenu))
             form.tsmClear.PerformClick()
             Assert.That(form.txtDay20.Text, [Is].Empty)
+
+            ' The menu opened again from the keyboard has no day: Clear and Excel paste do nothing.
+            Clipboard.SetText("一" & vbCrLf & "二" & vbCrLf)
+            form.tsmClear.PerformClick()
+            form.tsmExcelPast.PerformClick()
+            Assert.That(form.txtDay1.Text, [Is].Empty)
         End Using
     End Sub
 
