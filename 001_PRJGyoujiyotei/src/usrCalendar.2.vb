@@ -1,4 +1,0 @@
-Partial Public Class usrCalendar
-    Inherits System.Windows.Forms.UserControl
-
-End Class
