@@ -1,8 +1,6 @@
 using System;
 using System.Data;
 using System.Windows.Forms;
-using Microsoft.VisualBasic;
-using Microsoft.VisualBasic.CompilerServices;
 
 namespace PRJ_JisuIchiran
 {
@@ -30,9 +28,7 @@ namespace PRJ_JisuIchiran
             // Every slot 1..41 gets the same 17 columns. A row can therefore hold at most 41
             // subject, sub-subject and total entries, the grand total included. Writing slot 42
             // would fail because DataRow has no column with that name.
-            for (int mCnt = 1, loopTo = 41;
-                mCnt <= loopTo;
-                mCnt++)
+            for (int mCnt = 1; mCnt <= 41; mCnt++)
             {
                 dt.Columns.Add("Subject" + mCnt.ToString(), typeof(string));
                 dt.Columns.Add("Kamoku" + mCnt.ToString(), typeof(string));
@@ -59,8 +55,7 @@ namespace PRJ_JisuIchiran
             dt.Columns.Add("SheetNm", typeof(string));
             dt.Columns.Add("BKey", typeof(string));
             dt.Columns.Add("KamokuCount", typeof(string));
-            // The finally block closes the connection whether the loop finishes or throws. The
-            // rethrow leaves the exception unchanged for the caller.
+            // The finally block closes the connection whether the loop finishes or throws.
             try
             {
                 var de = new ComClass.CL();
@@ -68,33 +63,24 @@ namespace PRJ_JisuIchiran
                 // DBオープン
                 ComDB.DBGlobal.G_DB.Connect();
                 // 印刷対象のデータを設定
-                int mLoopCnt;
                 // FromID and ToID are positions in lstNenClass.DataSource, not IDs. Both must be
                 // valid row indexes there.
-                var loopTo1 = ToID;
-                for (mLoopCnt = FromID; mLoopCnt <= loopTo1; mLoopCnt++)
+                for (int mLoopCnt = FromID; mLoopCnt <= ToID; mLoopCnt++)
                 {
                     var mDt = (DataTable)lstNenClass.DataSource;
 
                     // 印刷対象のクラスの取得
-                    int mFindNen = Conversions.ToInteger(mDt.Rows[mLoopCnt]["Nen"].ToString());
+                    int mFindNen = int.Parse(mDt.Rows[mLoopCnt]["Nen"].ToString());
                     string mFindClassid = mDt.Rows[mLoopCnt]["ClassId"].ToString();
                     string mFindJidoid = mDt.Rows[mLoopCnt]["JidoId"].ToString();
                     string mFindTeacherid = mDt.Rows[mLoopCnt]["TeacherId"].ToString();
                     // A homeroom-teacher row is searched by teacher alone. Grade 0 and class " "
                     // send it to the first query branch below.
-                    if (Operators.CompareString(mDt.Rows[mLoopCnt]["TeacherKbn"].ToString(), ComShare.CS.InputCharTypeExtend.ToID(ComShare.CS.clsCst.先生区分.担任者), false) == 0)
+                    if (mDt.Rows[mLoopCnt]["TeacherKbn"].ToString() == ComShare.CS.InputCharTypeExtend.ToID(ComShare.CS.clsCst.先生区分.担任者))
                     {
                         mFindNen = 0;            // 学年
                         mFindClassid = " ";      // クラス
                     }
-
-                    ComClass.LIST_JD_SYUUAN lJD_SYUUAN;
-                    ComClass.LIST_JD_MSUBJECT lJD_MSUBJECT;
-                    ComClass.LIST_JD_JISUU lJD_JISUU;
-                    lJD_SYUUAN = null;
-                    lJD_MSUBJECT = null;
-                    lJD_JISUU = null;
 
                     // クラスリスト検索パターン変更
                     if (mFindNen == 0)
@@ -129,10 +115,10 @@ namespace PRJ_JisuIchiran
                     dtrNew["BKey"] = mFindTeacherid + mFindClassid + mFindJidoid;
                     // Month and day are padded to two digits, so the 3rd of March prints as month
                     // "03" and day "03" under a four-digit year.
-                    dtrNew["OutputDate"] = "出力日:" + string.Format("{0}/{1}/{2}", DateAndTime.Now.Year, DateAndTime.Now.Month.ToString().PadLeft(2, '0'), DateAndTime.Now.Day.ToString().PadLeft(2, '0'));
+                    dtrNew["OutputDate"] = "出力日:" + string.Format("{0}/{1}/{2}", DateTime.Now.Year, DateTime.Now.Month.ToString().PadLeft(2, '0'), DateTime.Now.Day.ToString().PadLeft(2, '0'));
                     // Only pupil-type rows carry grade and class in their names. Other rows show
                     // the teacher name alone.
-                    if (Operators.ConditionalCompareObjectEqual(mDt.Rows[mLoopCnt]["TeacherKbn"], ComShare.CS.InputCharTypeExtend.ToID(ComShare.CS.clsCst.先生区分.児童生徒), false))
+                    if (mDt.Rows[mLoopCnt]["TeacherKbn"].ToString() == ComShare.CS.InputCharTypeExtend.ToID(ComShare.CS.clsCst.先生区分.児童生徒))
                     {
                         if (string.IsNullOrEmpty(mFindJidoid))
                         {
@@ -159,7 +145,7 @@ namespace PRJ_JisuIchiran
                     dtrNew["Kumi"] = mDt.Rows[mLoopCnt]["Kumi"];
                     // The second and third arguments are the selected from and to months. Every
                     // Find call below reads from this one set of totals for the chosen range.
-                    var lsstJD_SYUUAN_PRINT = new ComClass.LIST_JD_SYUUAN_PRINT(de, 1, Conversions.ToString(cmbFromMonth.SelectedValue), Conversions.ToString(cmbToMonth.SelectedValue), D_TC_PERIOD, ComShare.GL.clsGlobal.G_Gaki);
+                    var lstJD_SYUUAN_PRINT = new ComClass.LIST_JD_SYUUAN_PRINT(de, 1, (string)cmbFromMonth.SelectedValue, (string)cmbToMonth.SelectedValue, D_TC_PERIOD, ComShare.GL.clsGlobal.G_Gaki);
                     // mSubCount is the next free 1-based slot. It moves forward once per written
                     // entry, so slot order follows the subject list order.
                     int mSubCount = 1;
@@ -179,11 +165,11 @@ namespace PRJ_JisuIchiran
                             // (FindSyukei) rather than its own row (FindData).
                             if (drMSubject.KeiHyojiFlg != 1m)
                             {
-                                cJD_SYUUAN_PRINT = lsstJD_SYUUAN_PRINT.FindData(drMSubject.SubjectSeqNo);
+                                cJD_SYUUAN_PRINT = lstJD_SYUUAN_PRINT.FindData(drMSubject.SubjectSeqNo);
                             }
                             else
                             {
-                                cJD_SYUUAN_PRINT = lsstJD_SYUUAN_PRINT.FindSyukei(drMSubject.SubjectSeqNo);
+                                cJD_SYUUAN_PRINT = lstJD_SYUUAN_PRINT.FindSyukei(drMSubject.SubjectSeqNo);
                             }
 
                             // Monthly (M), term (G) and yearly (N) columns take standard, actual
@@ -207,8 +193,7 @@ namespace PRJ_JisuIchiran
                         {
                             // A subject with sub-subjects takes Count + 1 slots: one per
                             // sub-subject, then one "合計" slot for the subject.
-                            int loopTo2 = drMSubject.SubKamoku.Count - 1;
-                            for (int wCount = 0; wCount <= loopTo2; wCount++)
+                            for (int wCount = 0; wCount < drMSubject.SubKamoku.Count; wCount++)
                             {
                                 dtrNew["Subject" + mSubCount.ToString()] = drMSubject.SubKamoku[wCount].SubjectNm;
                                 dtrNew["Kamoku" + mSubCount.ToString()] = drMSubject.SubjectNm;
@@ -230,7 +215,7 @@ namespace PRJ_JisuIchiran
 
                                 // Sub-subject figures are looked up by the sub-subject's own
                                 // sequence number, not the parent's.
-                                var cJD_SYUUAN_PRINT = lsstJD_SYUUAN_PRINT.FindData(drMSubject.SubKamoku[wCount].SubjectSeqNo);
+                                var cJD_SYUUAN_PRINT = lstJD_SYUUAN_PRINT.FindData(drMSubject.SubKamoku[wCount].SubjectSeqNo);
                                 SetJisuu(dtrNew, "MHyouzyun" + mSubCount.ToString(), cJD_SYUUAN_PRINT.RHyojun);
                                 SetJisuu(dtrNew, "MZissi" + mSubCount.ToString(), cJD_SYUUAN_PRINT.RRuikei);
                                 SetJisuu(dtrNew, "MNokori" + mSubCount.ToString(), cJD_SYUUAN_PRINT.RZansu);
@@ -254,7 +239,7 @@ namespace PRJ_JisuIchiran
                             dtrNew["bolKeihyoji" + mSubCount.ToString()] = "0";
                             {
                                 // 科目用の集計を利用する
-                                var cJD_SYUUAN_PRINT = lsstJD_SYUUAN_PRINT.FindKyokaGokei(drMSubject.SubjectSeqNo);
+                                var cJD_SYUUAN_PRINT = lstJD_SYUUAN_PRINT.FindKyokaGokei(drMSubject.SubjectSeqNo);
                                 SetJisuu(dtrNew, "MHyouzyun" + mSubCount.ToString(), cJD_SYUUAN_PRINT.RHyojun);
                                 SetJisuu(dtrNew, "MZissi" + mSubCount.ToString(), cJD_SYUUAN_PRINT.RRuikei);
                                 SetJisuu(dtrNew, "MNokori" + mSubCount.ToString(), cJD_SYUUAN_PRINT.RZansu);
@@ -285,7 +270,7 @@ namespace PRJ_JisuIchiran
                         {
 
                             // 総合計用
-                            var cJD_SYUUAN_PRINT = lsstJD_SYUUAN_PRINT.FindAllTotal();
+                            var cJD_SYUUAN_PRINT = lstJD_SYUUAN_PRINT.FindAllTotal();
                             SetJisuu(dtrNew, "MHyouzyun" + mSubCount.ToString(), cJD_SYUUAN_PRINT.RHyojun);
                             SetJisuu(dtrNew, "MZissi" + mSubCount.ToString(), cJD_SYUUAN_PRINT.RRuikei);
                             SetJisuu(dtrNew, "MNokori" + mSubCount.ToString(), cJD_SYUUAN_PRINT.RZansu);
@@ -310,14 +295,10 @@ namespace PRJ_JisuIchiran
 
                 return dt;
             }
-            catch (Exception)
-            {
-                throw;
-            }
             finally
             {
-                // The argument true is passed on every exit path, including when the rethrow above
-                // runs.
+                // The argument true is passed on every exit path, including when an exception is
+                // thrown.
                 ComDB.DBGlobal.G_DB.DisConnect(true);
             }
         }
@@ -329,7 +310,7 @@ namespace PRJ_JisuIchiran
             DataTable dt = ((DataTable)lstNenClass.DataSource).Copy();
             // Gakisei is read from the selected row before the dialog runs. It must convert to an
             // integer for MakeExcelFile below.
-            string test = dt.Rows[lstNenClass.SelectedIndex]["Gakisei"].ToString();
+            string mGakisei = dt.Rows[lstNenClass.SelectedIndex]["Gakisei"].ToString();
             int pFromID;
             int pToID;
             ComShare.CS.clsCst.rptKbn pRptKbn;
@@ -380,7 +361,7 @@ namespace PRJ_JisuIchiran
             if (!string.IsNullOrEmpty(mStrFilePath))
             {
                 // Excel出力処理(テンプレートファイルは「EXL_TMP_FILE」)
-                MakeExcelFile(mStrFilePath, (int)pRptKbn, pFromID, pToID, Conversions.ToInteger(test));
+                MakeExcelFile(mStrFilePath, (int)pRptKbn, pFromID, pToID, int.Parse(mGakisei));
 
                 // メッセージ表示(XXXXファイルに出力しました)
                 ComShare.MS.clsMsg.ShowMessage(this, ComShare.MS.clsMsg.メッセージID.Excel形式ファイル出力);
