@@ -1,6 +1,6 @@
 Imports PRJ_Gyoujiyotei
 
-''' <summary>Jobs 4 and 5: edit a day in the calendar through its dialog, and in the list.</summary>
+''' <summary>Edit a day in the calendar through its dialog, and in the list.</summary>
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class EditTests
 

@@ -3,7 +3,7 @@ Imports ComShare.GL
 Imports ComShare.MS
 Imports PRJ_Gyoujiyotei
 
-''' <summary>Job 9: the five Excel layouts of F_Where (mode 1), written into copies of the templates.</summary>
+''' <summary>The five Excel layouts of F_Where (mode 1), written into copies of the templates.</summary>
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class ExcelTests
 

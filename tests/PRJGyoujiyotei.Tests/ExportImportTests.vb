@@ -3,7 +3,7 @@ Imports ComShare.GL
 Imports ComShare.MS
 Imports PRJ_Gyoujiyotei
 
-''' <summary>Job 7: export the year to a file and import months from such a file or from another
+''' <summary>Export the year to a file and import months from such a file or from another
 ''' teacher (F_Settei, opened by the export/import button after a save).</summary>
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class ExportImportTests

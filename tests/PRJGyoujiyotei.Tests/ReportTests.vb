@@ -5,7 +5,7 @@ Imports ComShare.MS
 Imports GrapeCity.ActiveReports.Document
 Imports PRJ_Gyoujiyotei
 
-''' <summary>Job 8: the Print button previews the five reports in F_Viewer through F_Where.</summary>
+''' <summary>The Print button previews the five reports in F_Viewer through F_Where.</summary>
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class ReportTests
 

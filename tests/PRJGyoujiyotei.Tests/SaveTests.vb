@@ -1,7 +1,7 @@
 Imports ComDB.DBGlobal
 Imports ComShare.GL
 
-''' <summary>Job 6: saving on Close (fncUpd): view choice, entries, open flag and, for a 総合
+''' <summary>Saving on Close (fncUpd): view choice, entries, open flag and, for a 総合
 ''' teacher, each class's attendance register, in one transaction.</summary>
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class SaveTests

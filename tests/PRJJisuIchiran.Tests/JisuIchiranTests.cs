@@ -8,7 +8,7 @@ using static PRJJisuIchiran.Tests.Screen;
 
 namespace PRJJisuIchiran.Tests
 {
-    /// <summary>Job 10: the class-hours list written to Excel, and its totals.</summary>
+    /// <summary>The class-hours list written to Excel, and its totals.</summary>
     [TestFixture, Apartment(System.Threading.ApartmentState.STA)]
     public class JisuIchiranTests
     {
