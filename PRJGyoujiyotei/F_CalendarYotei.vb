@@ -155,8 +155,7 @@ Public Class F_CalendarYotei
         _UpdFlg = True
 
         '(詳細参照で)日単位の予定テキストの文字だけ変える
-        Dim txtDayYotei As ComControl.ComEdit = Me.Owner.Controls.Find("txtDayC" & _strCtlKey, True)(0)
-        txtDayYotei.SetValue(_Yotei)
+        CType(Me.Owner.Controls.Find("txtDayC" & _strCtlKey, True)(0), ComControl.ComEdit).SetValue(_Yotei)
 
 
         ' Hol returns _Hol, which was just set from the checkbox.
