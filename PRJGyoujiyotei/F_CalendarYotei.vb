@@ -100,8 +100,8 @@ Public Class F_CalendarYotei
     End Property
 
     ''' <summary>
-    ''' Call this after Day, Yotei and Hol are set. It copies them into the controls, and the day is
-    ''' drawn in Color.Red, not colorFntHolDay.
+    ''' Call this after Day, Yotei and Hol are set. It copies them into the controls, and draws a
+    ''' holiday in Color.Red (not colorFntHolDay) and any other day in Color.Black.
     ''' </summary>
     Public Sub subInit()
 
@@ -128,8 +128,8 @@ Public Class F_CalendarYotei
     ' F_CalendarYotei_VisibleChanged
     '=====================================
     Private Sub F_CalendarYotei_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
-        ' Position is recorded only when ReVisibleFlg is True; otherwise LoadPositionX/Y stay 0
-        ' and each hide moves the form to (0, 0).
+        ' Position is recorded only when ReVisibleFlg is True. Each hide moves the form back to
+        ' the last recorded position, or to (0, 0) when none was recorded.
         If Me.Visible = True Then
             '表示だったら位置を記憶
             If _ReVisibleFlg = True Then
