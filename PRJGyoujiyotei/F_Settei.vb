@@ -392,20 +392,20 @@ Public Class F_Settei
 
         DB.Execute(sbCREATE.ToString(), False)
 
-        Dim sbINSERT_ As New System.Text.StringBuilder
+        Dim sbINSERT As New System.Text.StringBuilder
         ' The characters 日付 and 時刻 are copied literally. For example, 5 March at 14:07 gives
         ' "日付:03/05 時刻:14:07" under a culture using "/" and ":", which fits nvarchar(30).
         Dim CreateDateTime As String = Now.ToString("日付:MM/dd 時刻:HH:mm")
-        sbINSERT_.AppendLine("INSERT INTO M_EXPORT_YOTEI (")
-        sbINSERT_.AppendLine("     Nendo ")
-        sbINSERT_.AppendLine("    ,Nen ")
-        sbINSERT_.AppendLine("    ,CreateDateTime ")
-        sbINSERT_.AppendLine(") VALUES (")
-        sbINSERT_.AppendLine("     " & ComShare.clsUtil.gfncNullCnvInt(ComShare.GL.clsGlobal.G_Nendo))
-        sbINSERT_.AppendLine("    ," & ComShare.clsUtil.gfncNullCnvInt(ComShare.GL.clsGlobal.G_Nen))
-        sbINSERT_.AppendLine("    ," & ComShare.clsUtil.gfncNullCnvStr(CreateDateTime))
-        sbINSERT_.AppendLine(")")
-        DB.Execute(sbINSERT_.ToString(), False)
+        sbINSERT.AppendLine("INSERT INTO M_EXPORT_YOTEI (")
+        sbINSERT.AppendLine("     Nendo ")
+        sbINSERT.AppendLine("    ,Nen ")
+        sbINSERT.AppendLine("    ,CreateDateTime ")
+        sbINSERT.AppendLine(") VALUES (")
+        sbINSERT.AppendLine("     " & ComShare.clsUtil.gfncNullCnvInt(ComShare.GL.clsGlobal.G_Nendo))
+        sbINSERT.AppendLine("    ," & ComShare.clsUtil.gfncNullCnvInt(ComShare.GL.clsGlobal.G_Nen))
+        sbINSERT.AppendLine("    ," & ComShare.clsUtil.gfncNullCnvStr(CreateDateTime))
+        sbINSERT.AppendLine(")")
+        DB.Execute(sbINSERT.ToString(), False)
 
     End Sub
 
