@@ -4,9 +4,9 @@ using System.Windows.Forms;
 namespace PRJ_JisuIchiran
 {
     /// <summary>
-    /// The start of the class-hours list. The school system's menu program that signed the teacher
-    /// in and opened this screen is not here: this does its part. The teacher ID is the first
-    /// argument (the school's first teacher when there is none).
+    /// The start of the class-hours list: it signs the teacher in, as the school system's menu
+    /// program does, and opens the screen. The teacher ID is the first argument (the school's first
+    /// teacher when there is none).
     /// </summary>
     static class Program
     {
