@@ -328,7 +328,7 @@ Public Class F_Where
     ''' Only the A4 yearly option enables pnlYear, which holds the half-year choice (rdbKami,
     ''' rdbShimo). The other two options disable it.
     ''' </summary>
-    Private Sub rdbSheetNenkan_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdbA4.CheckedChanged
+    Private Sub rdbA4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdbA4.CheckedChanged
         If rdbA4.Checked Then
             Me.pnlYear.Enabled = True
         End If
