@@ -9,10 +9,6 @@ Imports AdvanceSoftware.ExcelCreator
 Imports ComShare.MS
 
 ''' <summary>
-''' F_Where
-''' </summary>
-''' <remarks></remarks>
-''' <summary>
 ''' Output dialog for the event schedule. Callers set Mode and, for the monthly option, SectMonth,
 ''' MonthCal and the calendar dates before showing it. OK then previews the chosen report or writes
 ''' it into an Excel file.
