@@ -358,17 +358,8 @@ Public Class F_Where
     Private Sub subGetExcelFileName(ByVal strTemplateName As String, ByVal strDefaultName As String)
 
         'get excel template and save as file
-        Dim strName As String = String.Empty
-        Dim strExcelTemplate As String = String.Empty
-        Dim strSaveFileDialog As String = String.Empty
-
-        strName = ""
-        strExcelTemplate = ""
-
-        strExcelTemplate = strTemplateName
-        strName = System.IO.Path.GetFileNameWithoutExtension(strExcelTemplate)
-
-        strSaveFileDialog = clsUtil.ExcelSaveFileDialog(Me, strExcelTemplate, strName)
+        Dim strName As String = System.IO.Path.GetFileNameWithoutExtension(strTemplateName)
+        Dim strSaveFileDialog As String = clsUtil.ExcelSaveFileDialog(Me, strTemplateName, strName)
 
         ' Nothing and "" are both turned into "", so callers need only one check.
         If Not String.IsNullOrEmpty(strSaveFileDialog) Then
