@@ -422,7 +422,7 @@ Public Class F_Where
                     ' Days_int 16 goes in columns E/F, with the date on row 7 and the event on row
                     ' 8.
                     Select Case Days_int
-                        Case 0, 7, 14, 21, 28, 35          'Sunday
+                        Case 0, 7, 14, 21, 28, 35          'Monday
                             strDayCell = "A"
                             strEventCell = "A"
                             strWeek2Cell = "B"
@@ -440,27 +440,27 @@ Public Class F_Where
                                 Case 35
                                     Row_int = 13
                             End Select
-                        Case 1, 8, 15, 22, 29, 36          'Monday
+                        Case 1, 8, 15, 22, 29, 36          'Tuesday
                             strDayCell = "C"
                             strEventCell = "C"
                             strWeek2Cell = "D"
-                        Case 2, 9, 16, 23, 30, 37          'Tuesday
+                        Case 2, 9, 16, 23, 30, 37          'Wednesday
                             strDayCell = "E"
                             strEventCell = "E"
                             strWeek2Cell = "F"
-                        Case 3, 10, 17, 24, 31, 38          'Wednesday
+                        Case 3, 10, 17, 24, 31, 38          'Thursday
                             strDayCell = "G"
                             strEventCell = "G"
                             strWeek2Cell = "H"
-                        Case 4, 11, 18, 25, 32, 39          'Thursday
+                        Case 4, 11, 18, 25, 32, 39          'Friday
                             strDayCell = "I"
                             strEventCell = "I"
                             strWeek2Cell = "J"
-                        Case 5, 12, 19, 26, 33, 40          'Friday
+                        Case 5, 12, 19, 26, 33, 40          'Saturday
                             strDayCell = "K"
                             strEventCell = "K"
                             strWeek2Cell = "L"
-                        Case 6, 13, 20, 27, 34, 41          'Saturday
+                        Case 6, 13, 20, 27, 34, 41          'Sunday
                             strDayCell = "M"
                             strEventCell = "M"
                             strWeek2Cell = "N"
