@@ -849,7 +849,7 @@ Public Class F_Where
 
         Dim gyoujiRec As TC_YOTEI = Nothing
         Dim strWeek As String = ""
-        Dim strKamiki As String = "行事予定表【年間_後半】"
+        Dim strSimoki As String = "行事予定表【年間_後半】"
         Dim today As Date
         Dim Row_int As Integer = 1
         Dim strDayCell As String = ""
@@ -861,7 +861,7 @@ Public Class F_Where
             With XlsCreator1
                 .OpenBook(strExcelFilePath, "")
                 .SheetNo = 0
-                .SheetName = strKamiki
+                .SheetName = strSimoki
                 Dim Gengo As GengoData = G_Gengo.GetGengoData(G_Nendo, "")
                 .Cell(NENKAN_TITLE).Value = "■" & Gengo.GengoName & Gengo.Wareki1 & "年度（" & G_Nendo.ToString & "）　行事予定表■"
                 ' January heads the fourth block, columns J/K, so its header goes to J2.
