@@ -874,43 +874,43 @@ Public Class F_Where
                     Select Case Month_int
                         Case 1
                             i_Nen = G_Nendo
-                            intGetudo = 10
+                            intGetudo = clsCommon.SECT_MONTH_10TH
                         Case 2
                             i_Nen = G_Nendo
-                            intGetudo = 11
+                            intGetudo = clsCommon.SECT_MONTH_11TH
                         Case 3
                             i_Nen = G_Nendo
-                            intGetudo = 12
+                            intGetudo = clsCommon.SECT_MONTH_12TH
                         Case 4
                             i_Nen = G_Nendo + 1
-                            intGetudo = 1
+                            intGetudo = clsCommon.SECT_MONTH_1TH
                         Case 5
                             i_Nen = G_Nendo + 1
-                            intGetudo = 2
+                            intGetudo = clsCommon.SECT_MONTH_2TH
                         Case 6
                             i_Nen = G_Nendo + 1
-                            intGetudo = 3
+                            intGetudo = clsCommon.SECT_MONTH_3TH
                     End Select
 
                     Row_int = 2
 
                     Select Case intGetudo
-                        Case 10
+                        Case clsCommon.SECT_MONTH_10TH
                             strDayCell = "A"
                             strEventCell = "B"
-                        Case 11
+                        Case clsCommon.SECT_MONTH_11TH
                             strDayCell = "D"
                             strEventCell = "E"
-                        Case 12
+                        Case clsCommon.SECT_MONTH_12TH
                             strDayCell = "G"
                             strEventCell = "H"
-                        Case 1
+                        Case clsCommon.SECT_MONTH_1TH
                             strDayCell = "J"
                             strEventCell = "K"
-                        Case 2
+                        Case clsCommon.SECT_MONTH_2TH
                             strDayCell = "M"
                             strEventCell = "N"
-                        Case 3
+                        Case clsCommon.SECT_MONTH_3TH
                             strDayCell = "P"
                             strEventCell = "Q"
                     End Select
