@@ -472,13 +472,13 @@ Public Class F_Where
                     ' another year.
                     If _intSectMonth = today.Month Then
                         Select Case today.DayOfWeek
-                            Case 1 : strWeek = "(月)"
-                            Case 2 : strWeek = "(火)"
-                            Case 3 : strWeek = "(水)"
-                            Case 4 : strWeek = "(木)"
-                            Case 5 : strWeek = "(金)"
-                            Case 6 : strWeek = "(土)"
-                            Case 0 : strWeek = "(日)"
+                            Case DayOfWeek.Monday : strWeek = "(月)"
+                            Case DayOfWeek.Tuesday : strWeek = "(火)"
+                            Case DayOfWeek.Wednesday : strWeek = "(水)"
+                            Case DayOfWeek.Thursday : strWeek = "(木)"
+                            Case DayOfWeek.Friday : strWeek = "(金)"
+                            Case DayOfWeek.Saturday : strWeek = "(土)"
+                            Case DayOfWeek.Sunday : strWeek = "(日)"
                         End Select
 
                         .Cell(strDayCell & Row_int.ToString()).Value = today.Month & "/" & today.Day
@@ -577,13 +577,13 @@ Public Class F_Where
 
                     .Cell(strDayCell & Row_int.ToString()).Value = CStr(Days_int)
                     Select Case today.DayOfWeek
-                        Case 1 : strWeek = "(月)"
-                        Case 2 : strWeek = "(火)"
-                        Case 3 : strWeek = "(水)"
-                        Case 4 : strWeek = "(木)"
-                        Case 5 : strWeek = "(金)"
-                        Case 6 : strWeek = "(土)"
-                        Case 0 : strWeek = "(日)"
+                        Case DayOfWeek.Monday : strWeek = "(月)"
+                        Case DayOfWeek.Tuesday : strWeek = "(火)"
+                        Case DayOfWeek.Wednesday : strWeek = "(水)"
+                        Case DayOfWeek.Thursday : strWeek = "(木)"
+                        Case DayOfWeek.Friday : strWeek = "(金)"
+                        Case DayOfWeek.Saturday : strWeek = "(土)"
+                        Case DayOfWeek.Sunday : strWeek = "(日)"
                     End Select
                     .Cell(strDayCell & (Row_int + 1).ToString()).Value = strWeek
 
@@ -711,13 +711,13 @@ Public Class F_Where
                         Row_int = Row_int + 2
                         .Cell(strDayCell & Row_int.ToString()).Value = CStr(Days_int)
                         Select Case today.DayOfWeek
-                            Case 1 : strWeek = "(月)"
-                            Case 2 : strWeek = "(火)"
-                            Case 3 : strWeek = "(水)"
-                            Case 4 : strWeek = "(木)"
-                            Case 5 : strWeek = "(金)"
-                            Case 6 : strWeek = "(土)"
-                            Case 0 : strWeek = "(日)"
+                            Case DayOfWeek.Monday : strWeek = "(月)"
+                            Case DayOfWeek.Tuesday : strWeek = "(火)"
+                            Case DayOfWeek.Wednesday : strWeek = "(水)"
+                            Case DayOfWeek.Thursday : strWeek = "(木)"
+                            Case DayOfWeek.Friday : strWeek = "(金)"
+                            Case DayOfWeek.Saturday : strWeek = "(土)"
+                            Case DayOfWeek.Sunday : strWeek = "(日)"
                         End Select
                         .Cell(strDayCell & (Row_int + 1).ToString()).Value = strWeek
 
@@ -807,13 +807,13 @@ Public Class F_Where
                         Row_int = Row_int + 2
                         .Cell(strDayCell & Row_int.ToString()).Value = CStr(Days_int)
                         Select Case today.DayOfWeek
-                            Case 1 : strWeek = "(月)"
-                            Case 2 : strWeek = "(火)"
-                            Case 3 : strWeek = "(水)"
-                            Case 4 : strWeek = "(木)"
-                            Case 5 : strWeek = "(金)"
-                            Case 6 : strWeek = "(土)"
-                            Case 0 : strWeek = "(日)"
+                            Case DayOfWeek.Monday : strWeek = "(月)"
+                            Case DayOfWeek.Tuesday : strWeek = "(火)"
+                            Case DayOfWeek.Wednesday : strWeek = "(水)"
+                            Case DayOfWeek.Thursday : strWeek = "(木)"
+                            Case DayOfWeek.Friday : strWeek = "(金)"
+                            Case DayOfWeek.Saturday : strWeek = "(土)"
+                            Case DayOfWeek.Sunday : strWeek = "(日)"
                         End Select
                         .Cell(strDayCell & (Row_int + 1).ToString()).Value = strWeek
 
@@ -921,13 +921,13 @@ Public Class F_Where
                         Row_int = Row_int + 2
                         .Cell(strDayCell & Row_int.ToString()).Value = CStr(Days_int)
                         Select Case today.DayOfWeek
-                            Case 1 : strWeek = "(月)"
-                            Case 2 : strWeek = "(火)"
-                            Case 3 : strWeek = "(水)"
-                            Case 4 : strWeek = "(木)"
-                            Case 5 : strWeek = "(金)"
-                            Case 6 : strWeek = "(土)"
-                            Case 0 : strWeek = "(日)"
+                            Case DayOfWeek.Monday : strWeek = "(月)"
+                            Case DayOfWeek.Tuesday : strWeek = "(火)"
+                            Case DayOfWeek.Wednesday : strWeek = "(水)"
+                            Case DayOfWeek.Thursday : strWeek = "(木)"
+                            Case DayOfWeek.Friday : strWeek = "(金)"
+                            Case DayOfWeek.Saturday : strWeek = "(土)"
+                            Case DayOfWeek.Sunday : strWeek = "(日)"
                         End Select
                         .Cell(strDayCell & (Row_int + 1).ToString()).Value = strWeek
 
