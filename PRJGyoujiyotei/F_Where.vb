@@ -16,7 +16,7 @@ Imports ComShare.MS
 Public Class F_Where
 
 #Region "Class Variables"
-    Private _intMode As Integer = 0
+    Private _intMode As Integer = clsCommon.FORM_MODE.OUTPUT_PRINT
     ''' <summary>
     ''' Assigning Nothing to an Integer gives 0, so an unset month or calendar type reads as 0.
     ''' </summary>
