@@ -67,7 +67,7 @@ Public Class F_Viewer
             rvwSindan.Toolbar.ToolStrip.Items.RemoveAt(24)
             rvwSindan.Toolbar.ToolStrip.Items.RemoveAt(23)
             ' Item 21 is kept aside before its removal and reinserted below.
-            Dim btn19 As ToolStripItem = rvwSindan.Toolbar.ToolStrip.Items(21)
+            Dim btn21 As ToolStripItem = rvwSindan.Toolbar.ToolStrip.Items(21)
             rvwSindan.Toolbar.ToolStrip.Items.RemoveAt(21)
             rvwSindan.Toolbar.ToolStrip.Items.RemoveAt(19)
             rvwSindan.Toolbar.ToolStrip.Items.RemoveAt(18)
@@ -87,7 +87,7 @@ Public Class F_Viewer
             Dim sep As ToolStripSeparator = New ToolStripSeparator
             ' Seven default items remain at 0 to 6, so index 7 places the saved item right after
             ' them, followed by the separator.
-            rvwSindan.Toolbar.ToolStrip.Items.Insert(7, btn19)
+            rvwSindan.Toolbar.ToolStrip.Items.Insert(7, btn21)
             rvwSindan.Toolbar.ToolStrip.Items.Insert(8, sep)
             rvwSindan.TouchModeButtonVisibility = GrapeCity.Viewer.Common.Model.TouchModeButtonVisibility.None
             rvwSindan.Visible = True
