@@ -9,10 +9,6 @@ Imports AdvanceSoftware.ExcelCreator
 Imports ComShare.MS
 
 ''' <summary>
-''' F_Where
-''' </summary>
-''' <remarks></remarks>
-''' <summary>
 ''' Output dialog for the event schedule. Callers set Mode and, for the monthly option, SectMonth,
 ''' MonthCal and the calendar dates before showing it. OK then previews the chosen report or writes
 ''' it into an Excel file.
@@ -20,7 +16,7 @@ Imports ComShare.MS
 Public Class F_Where
 
 #Region "Class Variables"
-    Private _intMode As Integer = 0
+    Private _intMode As Integer = clsCommon.FORM_MODE.OUTPUT_PRINT
     ''' <summary>
     ''' Assigning Nothing to an Integer gives 0, so an unset month or calendar type reads as 0.
     ''' </summary>
@@ -328,7 +324,7 @@ Public Class F_Where
     ''' Only the A4 yearly option enables pnlYear, which holds the half-year choice (rdbKami,
     ''' rdbShimo). The other two options disable it.
     ''' </summary>
-    Private Sub rdbSheetNenkan_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdbA4.CheckedChanged
+    Private Sub rdbA4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdbA4.CheckedChanged
         If rdbA4.Checked Then
             Me.pnlYear.Enabled = True
         End If
@@ -362,17 +358,8 @@ Public Class F_Where
     Private Sub subGetExcelFileName(ByVal strTemplateName As String, ByVal strDefaultName As String)
 
         'get excel template and save as file
-        Dim strName As String = String.Empty
-        Dim strExcelTemplate As String = String.Empty
-        Dim strSaveFileDialog As String = String.Empty
-
-        strName = ""
-        strExcelTemplate = ""
-
-        strExcelTemplate = strTemplateName
-        strName = System.IO.Path.GetFileNameWithoutExtension(strExcelTemplate)
-
-        strSaveFileDialog = clsUtil.ExcelSaveFileDialog(Me, strExcelTemplate, strName)
+        Dim strName As String = System.IO.Path.GetFileNameWithoutExtension(strTemplateName)
+        Dim strSaveFileDialog As String = clsUtil.ExcelSaveFileDialog(Me, strTemplateName, strName)
 
         ' Nothing and "" are both turned into "", so callers need only one check.
         If Not String.IsNullOrEmpty(strSaveFileDialog) Then
@@ -435,7 +422,7 @@ Public Class F_Where
                     ' Days_int 16 goes in columns E/F, with the date on row 7 and the event on row
                     ' 8.
                     Select Case Days_int
-                        Case 0, 7, 14, 21, 28, 35          'Sunday
+                        Case 0, 7, 14, 21, 28, 35          'Monday
                             strDayCell = "A"
                             strEventCell = "A"
                             strWeek2Cell = "B"
@@ -453,27 +440,27 @@ Public Class F_Where
                                 Case 35
                                     Row_int = 13
                             End Select
-                        Case 1, 8, 15, 22, 29, 36          'Monday
+                        Case 1, 8, 15, 22, 29, 36          'Tuesday
                             strDayCell = "C"
                             strEventCell = "C"
                             strWeek2Cell = "D"
-                        Case 2, 9, 16, 23, 30, 37          'Tuesday
+                        Case 2, 9, 16, 23, 30, 37          'Wednesday
                             strDayCell = "E"
                             strEventCell = "E"
                             strWeek2Cell = "F"
-                        Case 3, 10, 17, 24, 31, 38          'Wednesday
+                        Case 3, 10, 17, 24, 31, 38          'Thursday
                             strDayCell = "G"
                             strEventCell = "G"
                             strWeek2Cell = "H"
-                        Case 4, 11, 18, 25, 32, 39          'Thursday
+                        Case 4, 11, 18, 25, 32, 39          'Friday
                             strDayCell = "I"
                             strEventCell = "I"
                             strWeek2Cell = "J"
-                        Case 5, 12, 19, 26, 33, 40          'Friday
+                        Case 5, 12, 19, 26, 33, 40          'Saturday
                             strDayCell = "K"
                             strEventCell = "K"
                             strWeek2Cell = "L"
-                        Case 6, 13, 20, 27, 34, 41          'Saturday
+                        Case 6, 13, 20, 27, 34, 41          'Sunday
                             strDayCell = "M"
                             strEventCell = "M"
                             strWeek2Cell = "N"
@@ -485,13 +472,13 @@ Public Class F_Where
                     ' another year.
                     If _intSectMonth = today.Month Then
                         Select Case today.DayOfWeek
-                            Case 1 : strWeek = "(月)"
-                            Case 2 : strWeek = "(火)"
-                            Case 3 : strWeek = "(水)"
-                            Case 4 : strWeek = "(木)"
-                            Case 5 : strWeek = "(金)"
-                            Case 6 : strWeek = "(土)"
-                            Case 0 : strWeek = "(日)"
+                            Case DayOfWeek.Monday : strWeek = "(月)"
+                            Case DayOfWeek.Tuesday : strWeek = "(火)"
+                            Case DayOfWeek.Wednesday : strWeek = "(水)"
+                            Case DayOfWeek.Thursday : strWeek = "(木)"
+                            Case DayOfWeek.Friday : strWeek = "(金)"
+                            Case DayOfWeek.Saturday : strWeek = "(土)"
+                            Case DayOfWeek.Sunday : strWeek = "(日)"
                         End Select
 
                         .Cell(strDayCell & Row_int.ToString()).Value = today.Month & "/" & today.Day
@@ -590,13 +577,13 @@ Public Class F_Where
 
                     .Cell(strDayCell & Row_int.ToString()).Value = CStr(Days_int)
                     Select Case today.DayOfWeek
-                        Case 1 : strWeek = "(月)"
-                        Case 2 : strWeek = "(火)"
-                        Case 3 : strWeek = "(水)"
-                        Case 4 : strWeek = "(木)"
-                        Case 5 : strWeek = "(金)"
-                        Case 6 : strWeek = "(土)"
-                        Case 0 : strWeek = "(日)"
+                        Case DayOfWeek.Monday : strWeek = "(月)"
+                        Case DayOfWeek.Tuesday : strWeek = "(火)"
+                        Case DayOfWeek.Wednesday : strWeek = "(水)"
+                        Case DayOfWeek.Thursday : strWeek = "(木)"
+                        Case DayOfWeek.Friday : strWeek = "(金)"
+                        Case DayOfWeek.Saturday : strWeek = "(土)"
+                        Case DayOfWeek.Sunday : strWeek = "(日)"
                     End Select
                     .Cell(strDayCell & (Row_int + 1).ToString()).Value = strWeek
 
@@ -724,13 +711,13 @@ Public Class F_Where
                         Row_int = Row_int + 2
                         .Cell(strDayCell & Row_int.ToString()).Value = CStr(Days_int)
                         Select Case today.DayOfWeek
-                            Case 1 : strWeek = "(月)"
-                            Case 2 : strWeek = "(火)"
-                            Case 3 : strWeek = "(水)"
-                            Case 4 : strWeek = "(木)"
-                            Case 5 : strWeek = "(金)"
-                            Case 6 : strWeek = "(土)"
-                            Case 0 : strWeek = "(日)"
+                            Case DayOfWeek.Monday : strWeek = "(月)"
+                            Case DayOfWeek.Tuesday : strWeek = "(火)"
+                            Case DayOfWeek.Wednesday : strWeek = "(水)"
+                            Case DayOfWeek.Thursday : strWeek = "(木)"
+                            Case DayOfWeek.Friday : strWeek = "(金)"
+                            Case DayOfWeek.Saturday : strWeek = "(土)"
+                            Case DayOfWeek.Sunday : strWeek = "(日)"
                         End Select
                         .Cell(strDayCell & (Row_int + 1).ToString()).Value = strWeek
 
@@ -820,13 +807,13 @@ Public Class F_Where
                         Row_int = Row_int + 2
                         .Cell(strDayCell & Row_int.ToString()).Value = CStr(Days_int)
                         Select Case today.DayOfWeek
-                            Case 1 : strWeek = "(月)"
-                            Case 2 : strWeek = "(火)"
-                            Case 3 : strWeek = "(水)"
-                            Case 4 : strWeek = "(木)"
-                            Case 5 : strWeek = "(金)"
-                            Case 6 : strWeek = "(土)"
-                            Case 0 : strWeek = "(日)"
+                            Case DayOfWeek.Monday : strWeek = "(月)"
+                            Case DayOfWeek.Tuesday : strWeek = "(火)"
+                            Case DayOfWeek.Wednesday : strWeek = "(水)"
+                            Case DayOfWeek.Thursday : strWeek = "(木)"
+                            Case DayOfWeek.Friday : strWeek = "(金)"
+                            Case DayOfWeek.Saturday : strWeek = "(土)"
+                            Case DayOfWeek.Sunday : strWeek = "(日)"
                         End Select
                         .Cell(strDayCell & (Row_int + 1).ToString()).Value = strWeek
 
@@ -862,7 +849,7 @@ Public Class F_Where
 
         Dim gyoujiRec As TC_YOTEI = Nothing
         Dim strWeek As String = ""
-        Dim strKamiki As String = "行事予定表【年間_後半】"
+        Dim strSimoki As String = "行事予定表【年間_後半】"
         Dim today As Date
         Dim Row_int As Integer = 1
         Dim strDayCell As String = ""
@@ -874,7 +861,7 @@ Public Class F_Where
             With XlsCreator1
                 .OpenBook(strExcelFilePath, "")
                 .SheetNo = 0
-                .SheetName = strKamiki
+                .SheetName = strSimoki
                 Dim Gengo As GengoData = G_Gengo.GetGengoData(G_Nendo, "")
                 .Cell(NENKAN_TITLE).Value = "■" & Gengo.GengoName & Gengo.Wareki1 & "年度（" & G_Nendo.ToString & "）　行事予定表■"
                 ' January heads the fourth block, columns J/K, so its header goes to J2.
@@ -887,43 +874,43 @@ Public Class F_Where
                     Select Case Month_int
                         Case 1
                             i_Nen = G_Nendo
-                            intGetudo = 10
+                            intGetudo = clsCommon.SECT_MONTH_10TH
                         Case 2
                             i_Nen = G_Nendo
-                            intGetudo = 11
+                            intGetudo = clsCommon.SECT_MONTH_11TH
                         Case 3
                             i_Nen = G_Nendo
-                            intGetudo = 12
+                            intGetudo = clsCommon.SECT_MONTH_12TH
                         Case 4
                             i_Nen = G_Nendo + 1
-                            intGetudo = 1
+                            intGetudo = clsCommon.SECT_MONTH_1TH
                         Case 5
                             i_Nen = G_Nendo + 1
-                            intGetudo = 2
+                            intGetudo = clsCommon.SECT_MONTH_2TH
                         Case 6
                             i_Nen = G_Nendo + 1
-                            intGetudo = 3
+                            intGetudo = clsCommon.SECT_MONTH_3TH
                     End Select
 
                     Row_int = 2
 
                     Select Case intGetudo
-                        Case 10
+                        Case clsCommon.SECT_MONTH_10TH
                             strDayCell = "A"
                             strEventCell = "B"
-                        Case 11
+                        Case clsCommon.SECT_MONTH_11TH
                             strDayCell = "D"
                             strEventCell = "E"
-                        Case 12
+                        Case clsCommon.SECT_MONTH_12TH
                             strDayCell = "G"
                             strEventCell = "H"
-                        Case 1
+                        Case clsCommon.SECT_MONTH_1TH
                             strDayCell = "J"
                             strEventCell = "K"
-                        Case 2
+                        Case clsCommon.SECT_MONTH_2TH
                             strDayCell = "M"
                             strEventCell = "N"
-                        Case 3
+                        Case clsCommon.SECT_MONTH_3TH
                             strDayCell = "P"
                             strEventCell = "Q"
                     End Select
@@ -934,13 +921,13 @@ Public Class F_Where
                         Row_int = Row_int + 2
                         .Cell(strDayCell & Row_int.ToString()).Value = CStr(Days_int)
                         Select Case today.DayOfWeek
-                            Case 1 : strWeek = "(月)"
-                            Case 2 : strWeek = "(火)"
-                            Case 3 : strWeek = "(水)"
-                            Case 4 : strWeek = "(木)"
-                            Case 5 : strWeek = "(金)"
-                            Case 6 : strWeek = "(土)"
-                            Case 0 : strWeek = "(日)"
+                            Case DayOfWeek.Monday : strWeek = "(月)"
+                            Case DayOfWeek.Tuesday : strWeek = "(火)"
+                            Case DayOfWeek.Wednesday : strWeek = "(水)"
+                            Case DayOfWeek.Thursday : strWeek = "(木)"
+                            Case DayOfWeek.Friday : strWeek = "(金)"
+                            Case DayOfWeek.Saturday : strWeek = "(土)"
+                            Case DayOfWeek.Sunday : strWeek = "(日)"
                         End Select
                         .Cell(strDayCell & (Row_int + 1).ToString()).Value = strWeek
 
