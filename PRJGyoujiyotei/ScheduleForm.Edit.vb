@@ -161,7 +161,7 @@ Partial Public Class ScheduleForm
     ''' <summary>
     ''' テキストボックスマウスボタンダウン
     ''' </summary>
-    Private Sub SubjectMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtDay31.MouseDown, txtDay30.MouseDown, txtDay29.MouseDown, txtDay28.MouseDown, txtDay27.MouseDown, txtDay26.MouseDown, txtDay25.MouseDown, txtDay24.MouseDown, txtDay23.MouseDown, txtDay22.MouseDown, txtDay21.MouseDown, txtDay20.MouseDown, txtDay19.MouseDown, txtDay18.MouseDown, txtDay17.MouseDown, txtDay16.MouseDown, txtDay15.MouseDown, txtDay14.MouseDown, txtDay13.MouseDown, txtDay12.MouseDown, txtDay11.MouseDown, txtDay10.MouseDown, txtDay9.MouseDown, txtDay8.MouseDown, txtDay7.MouseDown, txtDay6.MouseDown, txtDay5.MouseDown, txtDay4.MouseDown, txtDay3.MouseDown, txtDay2.MouseDown, txtDay1.MouseDown
+    Private Sub txtDay_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtDay31.MouseDown, txtDay30.MouseDown, txtDay29.MouseDown, txtDay28.MouseDown, txtDay27.MouseDown, txtDay26.MouseDown, txtDay25.MouseDown, txtDay24.MouseDown, txtDay23.MouseDown, txtDay22.MouseDown, txtDay21.MouseDown, txtDay20.MouseDown, txtDay19.MouseDown, txtDay18.MouseDown, txtDay17.MouseDown, txtDay16.MouseDown, txtDay15.MouseDown, txtDay14.MouseDown, txtDay13.MouseDown, txtDay12.MouseDown, txtDay11.MouseDown, txtDay10.MouseDown, txtDay9.MouseDown, txtDay8.MouseDown, txtDay7.MouseDown, txtDay6.MouseDown, txtDay5.MouseDown, txtDay4.MouseDown, txtDay3.MouseDown, txtDay2.MouseDown, txtDay1.MouseDown
         Dim txtDay As ComControl.ComEdit
 
         '***  2015/03/26   vvv****

@@ -245,7 +245,7 @@ Partial Public Class ScheduleForm
     ''' <summary>
     ''' 画面表示時のイベント
     ''' </summary>
-    Private Sub F_Gyoujiyotei_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub ScheduleForm_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
         Dim FocusTextbox As Boolean
 
@@ -643,7 +643,7 @@ Partial Public Class ScheduleForm
     ''' <summary>
     ''' テキストにフォーカスが合った時にその周りのカレンダーの色を変える
     ''' </summary>
-    Private Sub txtDay_GotFocus(sender As Object, e As EventArgs) Handles txtDayC1_1.GotFocus, txtDayC1_2.GotFocus, txtDayC1_3.GotFocus, _
+    Private Sub txtDayC_GotFocus(sender As Object, e As EventArgs) Handles txtDayC1_1.GotFocus, txtDayC1_2.GotFocus, txtDayC1_3.GotFocus, _
                         txtDayC1_4.GotFocus, txtDayC1_5.GotFocus, txtDayC1_6.GotFocus, txtDayC1_7.GotFocus, _
                         txtDayC2_1.GotFocus, txtDayC2_2.GotFocus, txtDayC2_3.GotFocus, txtDayC2_4.GotFocus, txtDayC2_5.GotFocus, _
                         txtDayC2_6.GotFocus, txtDayC2_7.GotFocus, _
