@@ -11,7 +11,7 @@ Partial Public Class ScheduleForm
 
 #End Region
 
-#Region "議事録関連処理"
+#Region "行事予定関連処理"
     Private Sub subSetDayWeek(dtStartDate As DateTime)
         Dim lblDay As Label = Nothing
         Dim lblWd As Label = Nothing

@@ -31,8 +31,8 @@ Partial Public Class ScheduleForm
     Friend WithEvents pnlDayC2_7 As System.Windows.Forms.Panel
     Friend WithEvents cmbMonth As ComControl.ComHimaMonthCombo
     ''' <summary>
-    ''' Context menu with cut, copy, paste, clear and an Excel paste entry. The existing comment on
-    ''' HtDbDateCal places it under menu control, keyed by month.
+    ''' Context menu with cut, copy, paste, clear and an Excel paste entry. A right-click on a day
+    ''' box of the list attaches it to that box.
     ''' </summary>
     Friend WithEvents cmsMenu As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents tsmCut As System.Windows.Forms.ToolStripMenuItem
@@ -42,13 +42,12 @@ Partial Public Class ScheduleForm
     Friend WithEvents tsmExcelPast As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents pnlDayC5_1 As System.Windows.Forms.Panel
     ''' <summary>
-    ''' Sub-panel for the registration method. The existing comment on _execMode records the method
-    ''' as 1 for closed and 2 for open.
+    ''' Sub-panel for the registration method, closed or open.
     ''' </summary>
     Friend WithEvents subPnlOpen As ComControl.ComHimaSubPanel
     ''' <summary>
-    ''' rdoClose corresponds to _execMode = 1 and rdoOpen to 2. These radio buttons and the field
-    ''' must be kept consistent.
+    ''' rdoOpen is checked when the teacher's OpenFlg is 1 and rdoClose otherwise. Saving writes
+    ''' OpenFlg back as 1 for open and 0 for closed.
     ''' </summary>
     Friend WithEvents rdoClose As ComControl.ComRadioButton
     Friend WithEvents rdoOpen As ComControl.ComRadioButton
