@@ -389,8 +389,9 @@ Partial Public Class ScheduleForm
     End Sub
 
     Private Sub subPrintExcelExec(ByVal mode As Integer)
-        ' Only mode 0 checks for a usable printer first. Other modes go straight to the dialog.
-        If mode = 0 Then
+        ' Only the print mode checks for a usable printer first. Other modes go straight to the
+        ' dialog.
+        If mode = clsCommon.FORM_MODE.OUTPUT_PRINT Then
             Using p As New Drawing.Printing.PrintDocument
                 If p.PrinterSettings Is Nothing Then
                     MS.clsMsg.ShowMessage(Me, MS.clsMsg.メッセージID.印刷指定エラーInfo)
@@ -412,11 +413,10 @@ Partial Public Class ScheduleForm
             fwhere.SectMonth = _Sectmonth
             Select Case True
                 Case rdoCal.Checked
-                    ' MonthCal is 1 for calendar and 2 for list. If neither option is checked, it
-                    ' is left unset.
-                    fwhere.MonthCal = 1
+                    ' If neither option is checked, MonthCal is left unset.
+                    fwhere.MonthCal = clsCommon.MONTH_CAL.CALENDAR
                 Case rdoList.Checked
-                    fwhere.MonthCal = 2
+                    fwhere.MonthCal = clsCommon.MONTH_CAL.LIST
             End Select
 
             fwhere.CalFirstDate = _strFirstDate
@@ -442,9 +442,9 @@ Partial Public Class ScheduleForm
                 Dim TC_PRINT_DEFAULT As ComTeacher.TC_PRINT_DEFAULT = G_TC.L_TC_PRINT_DEFAULT.FindData(System.Reflection.MethodBase.GetCurrentMethod().DeclaringType.Name)
                 Select Case True
                     Case rdoCal.Checked
-                        TC_PRINT_DEFAULT.S01 = 1
+                        TC_PRINT_DEFAULT.S01 = OptCal.Cal
                     Case rdoList.Checked
-                        TC_PRINT_DEFAULT.S01 = 2
+                        TC_PRINT_DEFAULT.S01 = OptCal.List
                 End Select
                 ' An empty Title means no print-default row exists yet for this teacher.
                 If TC_PRINT_DEFAULT.Title = String.Empty Then
@@ -459,9 +459,9 @@ Partial Public Class ScheduleForm
                 With G_TC.D_TC_INFO
                     Select Case True
                         Case rdoOpen.Checked
-                            .OpenFlg = 1
+                            .OpenFlg = OptOpenFlg.Open
                         Case rdoClose.Checked
-                            .OpenFlg = 0
+                            .OpenFlg = OptOpenFlg.Close
                     End Select
                 End With
                 G_TC.D_TC_INFO.updateM_SENSEI(G_DB)

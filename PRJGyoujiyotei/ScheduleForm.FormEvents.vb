@@ -596,8 +596,7 @@ Partial Public Class ScheduleForm
             Me.F_CalendarYotei.Dispose()
             Me.F_CalendarYotei = Nothing
         End If
-        ' 0 selects the print preview path of subPrintExcelExec; the Excel button passes 1.
-        Call subPrintExcelExec(0)
+        Call subPrintExcelExec(ComShare.clsCommon.FORM_MODE.OUTPUT_PRINT)
     End Sub
 
     'Excel出力時（閉じるボタン以外の動作）
@@ -608,7 +607,7 @@ Partial Public Class ScheduleForm
             Me.F_CalendarYotei.Dispose()
             Me.F_CalendarYotei = Nothing
         End If
-        Call subPrintExcelExec(1)
+        Call subPrintExcelExec(ComShare.clsCommon.FORM_MODE.OUTPUT_EXCEL)
     End Sub
 
     ''' <summary>

@@ -52,13 +52,13 @@ Partial Public Class ScheduleForm
             Call Me.SetClassInfo()
             Call Me.subSetComboBox()
 
-            ' Mode 0 shows no back button, and modes 1 and 2 show a close button.
+            ' Mode 0 shows no back button, and the insert and update modes show a close button.
             Select Case _execMode
                 Case 0
                     Me.戻るボタン = ComHimaFormB.クローズ種類.なし
-                Case 1
+                Case ComShare.GL.clsZaiko.ProcMode.MODE_INSERT
                     Me.戻るボタン = ComHimaFormB.クローズ種類.閉じる
-                Case 2
+                Case ComShare.GL.clsZaiko.ProcMode.MODE_UPDATE
                     Me.戻るボタン = ComHimaFormB.クローズ種類.閉じる
             End Select
 
@@ -69,29 +69,29 @@ Partial Public Class ScheduleForm
             dataPrint = G_TC.L_TC_PRINT_DEFAULT.FindData(MethodBase.GetCurrentMethod.DeclaringType.Name)
             strOptCal = dataPrint.S01
 
-            ' With no saved default the calendar view is used, and execMode 2 always forces the
-            ' list view.
+            ' With no saved default the calendar view is used, and the update mode always forces
+            ' the list view.
             If strOptCal = "" Then
-                strOptCal = 1
+                strOptCal = OptCal.Cal
             End If
 
-            If _execMode = 2 Then
-                strOptCal = 2
+            If _execMode = ComShare.GL.clsZaiko.ProcMode.MODE_UPDATE Then
+                strOptCal = OptCal.List
             End If
 
-            ' A value other than 1 or 2 leaves both panels as they are and leaves _SectOptCal at
-            ' 0.
+            ' A value other than Cal or List leaves both panels as they are and leaves _SectOptCal
+            ' at 0.
             Select Case CType(strOptCal, Integer)
-                Case 1
+                Case OptCal.Cal
                     rdoCal.Checked = True
                     pnlCalendar.Visible = True
                     pnlList.Visible = False
-                    _SectOptCal = 1
-                Case 2
+                    _SectOptCal = OptCal.Cal
+                Case OptCal.List
                     rdoList.Checked = True
                     pnlCalendar.Visible = False
                     pnlList.Visible = True
-                    _SectOptCal = 2
+                    _SectOptCal = OptCal.List
             End Select
 
             Dim dtStartDate As Date = Nothing
@@ -127,7 +127,7 @@ Partial Public Class ScheduleForm
             If _InitMonth = -1 OrElse _InitMonth = _ToDayMonth Then
 
                 Select Case CType(strOptCal, Integer)
-                    Case 1
+                    Case OptCal.Cal
                         ' Every cell is checked, so today's cell gets focus and the orange
                         ' background wherever it falls in the six weeks.
                         For Each key As String In HtDbDateCal.Keys
@@ -141,7 +141,7 @@ Partial Public Class ScheduleForm
 
                             End If
                         Next
-                    Case 2
+                    Case OptCal.List
                         ' The list has one box per day from txtDay1 to txtDay31, so the day of the
                         ' month selects the box directly.
                         CType(pnlList.Controls.Find("txtDay" & Now.Day, True)(0), ComEdit).Focus()
@@ -155,7 +155,7 @@ Partial Public Class ScheduleForm
 
             ' Only an OpenFlg of 1 counts as open. Any other number shows the schedule as closed.
             Select Case CType(g_C_JIKOU_JD_SYUUAN, Integer)
-                Case 1
+                Case OptOpenFlg.Open
                     rdoOpen.Checked = True
                 Case Else
                     rdoClose.Checked = True
