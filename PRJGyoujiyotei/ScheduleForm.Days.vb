@@ -95,9 +95,6 @@ Partial Public Class ScheduleForm
         Next
 
         ''一覧表示
-        lblWd = Nothing
-        chkDay = Nothing
-        enableFlg = False
         For intColCnt = 1 To 31
             lblDay = directCast(pnlList.Controls.Find("lblDay" & intColCnt, True)(0), Label)
             lblWd = directCast(pnlList.Controls.Find("lblWd" & intColCnt, True)(0), Label)
@@ -161,9 +158,6 @@ Partial Public Class ScheduleForm
         Dim lblDay As Label = Nothing
         Dim lblWd As Label = Nothing
         Dim txtDay As ComControl.ComEdit = Nothing
-
-        chkDayHoliday = Nothing
-        lblWd = Nothing
 
         Dim dtTempDate As New DateTime
         Dim dtEndDate As DateTime
@@ -270,7 +264,6 @@ Partial Public Class ScheduleForm
                 Next
             End If
         ElseIf rdoList.Checked Then
-            strDay = "" '月の開始日付(s)
             intDayShift = _Sectmonth
             ' The school year (G_Nendo) starts in April, so months 1 to 3 belong to the next
             ' calendar year. With G_Nendo 2024, month 2 gives "202502" and month 5 gives "202405".
@@ -321,7 +314,6 @@ Partial Public Class ScheduleForm
             Case OptCal.List
                 Dim intDay As Integer
 
-                strDay = "" '月の開始日付(s)
                 intDayShift = _Sectmonth
                 ' This builds the same year rule as the list display but keeps the slashes,
                 ' because subLstUpd_YOTEI needs them for IsDate and removes them itself. Day 31 of
@@ -354,7 +346,7 @@ Partial Public Class ScheduleForm
         Dim updFlg As Boolean = False
         ' An empty TeacherId means no stored record was found, so a new one is filled in.
         If TC_YOTEI.TeacherId = "" Then
-            TC_YOTEI.TeacherId = G_TeacherId.ToString
+            TC_YOTEI.TeacherId = G_TeacherId
             TC_YOTEI.Nendo = clsUtil.gfncNullDefInt(G_Nendo.ToString)
             TC_YOTEI.datDate = datDate
 

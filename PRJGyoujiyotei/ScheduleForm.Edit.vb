@@ -87,8 +87,6 @@ Partial Public Class ScheduleForm
             .strCtlKey = strDay
         End With
         '行事予定（対象外月 追加）
-        Cal_Month = Nothing
-        EndOf_Month = Nothing
         ' Month 1 to 12 currently shown.
         iMonth = _Sectmonth
         ' Months 1 to 3 belong to the following calendar year of the school year G_Nendo. With

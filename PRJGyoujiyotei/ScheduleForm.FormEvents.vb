@@ -327,8 +327,8 @@ Partial Public Class ScheduleForm
     Private Sub rdoCalList_Click(sender As Object, e As EventArgs) Handles rdoList.Click, rdoCal.Click
         Try
             '同じボタンを押した場合は処理を抜ける
-            If True = CBool(If(rdoCal.Checked AndAlso _SectOptCal = OptCal.Cal, True, False)) Then Exit Sub
-            If True = CBool(If(rdoList.Checked AndAlso _SectOptCal = OptCal.List, True, False)) Then Exit Sub
+            If rdoCal.Checked AndAlso _SectOptCal = OptCal.Cal Then Exit Sub
+            If rdoList.Checked AndAlso _SectOptCal = OptCal.List Then Exit Sub
 
             Select Case True
                 Case rdoCal.Checked
@@ -354,7 +354,7 @@ Partial Public Class ScheduleForm
             '取消・再実行情報の制御
             Call AllClearUndoRedo()
 
-            Dim SetDate As DateTime = Nothing
+            Dim SetDate As DateTime
             Select Case _Sectmonth
                 Case 1 To 3
                     ' Months 1 to 3 belong to the following calendar year of fiscal year G_Nendo.
@@ -420,7 +420,7 @@ Partial Public Class ScheduleForm
 
             cmbMonth.SelectedValue = _Sectmonth
 
-            Dim SetDate As DateTime = Nothing
+            Dim SetDate As DateTime
             Select Case _Sectmonth
                 Case 1 To 3
                     SetDate = (clsGlobal.G_Nendo + 1) & "/" & _Sectmonth.ToString.PadLeft(2, "0"c) & "/01"
@@ -571,7 +571,7 @@ Partial Public Class ScheduleForm
                 '取消・再実行情報の制御
                 Call Me.AllClearUndoRedo()
 
-                Dim SetDate As DateTime = Nothing
+                Dim SetDate As DateTime
                 Select Case _Sectmonth
                     Case 1 To 3
                         SetDate = (clsGlobal.G_Nendo + 1) & "/" & _Sectmonth.ToString.PadLeft(2, "0"c) & "/01"

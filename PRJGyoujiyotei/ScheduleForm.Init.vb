@@ -94,9 +94,8 @@ Partial Public Class ScheduleForm
                     _SectOptCal = OptCal.List
             End Select
 
-            Dim dtStartDate As Date = Nothing
+            Dim dtStartDate As Date
             _ToDayMonth = Now.Month
-            If Now.Month < 10 Then _ToDayMonth = Now.Month
 
             If _InitMonth = -1 Then
                 cmbMonth.SelectedValue = _ToDayMonth
@@ -151,10 +150,8 @@ Partial Public Class ScheduleForm
                 txtDay1.Focus()
             End If
 
-            Dim g_C_JIKOU_JD_SYUUAN As String = G_TC.D_TC_INFO.OpenFlg
-
             ' Only an OpenFlg of 1 counts as open. Any other number shows the schedule as closed.
-            Select Case CType(g_C_JIKOU_JD_SYUUAN, Integer)
+            Select Case G_TC.D_TC_INFO.OpenFlg
                 Case OptOpenFlg.Open
                     rdoOpen.Checked = True
                 Case Else
@@ -183,7 +180,7 @@ Partial Public Class ScheduleForm
             Call Me.subSetList(IIf(rdoCal.Checked, OptCal.Cal, OptCal.List))
             _Sectmonth = cmbMonth.SelectedValue
 
-            Dim dtStartDate As Date = Nothing
+            Dim dtStartDate As Date
 
             Select Case _Sectmonth
                 Case 1 To 3
@@ -223,7 +220,6 @@ Partial Public Class ScheduleForm
         ' month remain.
         If HtDbDateCal Is Nothing = False Then
             HtDbDateCal.Clear()
-            HtDbDateCal = Nothing
         End If
 
         HtDbDateCal = New Hashtable
