@@ -299,16 +299,16 @@ Partial Public Class ScheduleForm
     End Sub
 
     Private Sub subSetList(intOptCal As OptCal)
-        Dim strKey3 As String
+        Dim strKey As String
         Dim strDay As String
         Dim intDayShift As Integer
 
         Select Case intOptCal
             Case OptCal.Cal
-                For Each strKey3 In HtDbDateCal.Keys
+                For Each strKey In HtDbDateCal.Keys
                     ' Every one of the 42 cells is passed, including leading and trailing days of
                     ' the neighbouring months, with the label Tag as the holiday flag.
-                    subLstUpd_YOTEI(HtDbDateCal.Item(strKey3).ToString, directCast(pnlCalendar.Controls.Find("lblDayC" & strKey3, True)(0), Label).Tag, directCast(pnlCalendar.Controls.Find("txtDayC" & strKey3, True)(0), ComControl.ComEdit).Text)
+                    subLstUpd_YOTEI(HtDbDateCal.Item(strKey).ToString, directCast(pnlCalendar.Controls.Find("lblDayC" & strKey, True)(0), Label).Tag, directCast(pnlCalendar.Controls.Find("txtDayC" & strKey, True)(0), ComControl.ComEdit).Text)
                 Next
 
             Case OptCal.List

@@ -44,7 +44,7 @@ Partial Public Class ScheduleForm
         Dim iMonth As Integer
         ' The name suffix, such as "2_4" from txtDayC2_4, is the key into HtDbDateCal. It also
         ' finds the matching lblDayC and txtDayC.
-        Dim strDay As String = Replace(CType(sender, ComControl.ComEdit).Name, "txtDayC", "")
+        Dim strKey As String = Replace(CType(sender, ComControl.ComEdit).Name, "txtDayC", "")
         Dim strWeek As String = ""
         Dim txtDayC As ComControl.ComEdit = Nothing
 
@@ -55,7 +55,7 @@ Partial Public Class ScheduleForm
         End If
         '***  2015/03/26   ^^^
 
-        Day = HtDbDateCal(strDay)
+        Day = HtDbDateCal(strKey)
 
         Select Case Day.DayOfWeek
             Case DayOfWeek.Monday
@@ -76,15 +76,15 @@ Partial Public Class ScheduleForm
 
 
         ' Find returns an empty array when no control has that name, and indexing it then throws.
-        lblDayC = CType(pnlCalendar.Controls.Find("lblDayC" + strDay, True)(0), Label)
-        txtDayC = CType(pnlCalendar.Controls.Find("txtDayC" + strDay, True)(0), ComControl.ComEdit)
+        lblDayC = CType(pnlCalendar.Controls.Find("lblDayC" + strKey, True)(0), Label)
+        txtDayC = CType(pnlCalendar.Controls.Find("txtDayC" + strKey, True)(0), ComControl.ComEdit)
 
         With F_CalendarYotei
-            .Day = CDate(HtDbDateCal(strDay)).ToString("M/d") + strWeek
+            .Day = CDate(HtDbDateCal(strKey)).ToString("M/d") + strWeek
             ' A label Tag of 1 marks the day as a holiday.
             .Hol = IIf(lblDayC.Tag = 1, True, False)
             .Yotei = txtDayC.Text
-            .strCtlKey = strDay
+            .strCtlKey = strKey
         End With
         '行事予定（対象外月 追加）
         ' Month 1 to 12 currently shown.
@@ -102,7 +102,7 @@ Partial Public Class ScheduleForm
         EndOf_Month = Cal_Month.AddMonths(1).AddDays(-1)
         ' Grid cells can show days from the months before and after. OutFlg marks any date outside
         ' the selected month.
-        If CDate(HtDbDateCal(strDay)) >= Cal_Month And CDate(HtDbDateCal(strDay)) <= EndOf_Month Then
+        If CDate(HtDbDateCal(strKey)) >= Cal_Month And CDate(HtDbDateCal(strKey)) <= EndOf_Month Then
             F_CalendarYotei.OutFlg = False
         Else
             F_CalendarYotei.OutFlg = True
@@ -110,25 +110,25 @@ Partial Public Class ScheduleForm
 
         ' Saturday and Sunday get their own text colour. Each weekday group also has a separate
         ' background for today.
-        If CType(HtDbDateCal(strDay), DateTime).DayOfWeek = DayOfWeek.Saturday Then
+        If CType(HtDbDateCal(strKey), DateTime).DayOfWeek = DayOfWeek.Saturday Then
             F_CalendarYotei.BeforeFntColor = colorFntSatDay
             ' Now.ToShortDateString is converted back to a midnight date. The match therefore
             ' holds only when the stored date carries no time of day.
-            If CType(HtDbDateCal(strDay), DateTime) = Now.ToShortDateString Then
+            If CType(HtDbDateCal(strKey), DateTime) = Now.ToShortDateString Then
                 F_CalendarYotei.BeforeBkColor = colorBkSatToDay
             Else
                 F_CalendarYotei.BeforeBkColor = colorBkSatDay
             End If
-        ElseIf CType(HtDbDateCal(strDay), DateTime).DayOfWeek = DayOfWeek.Sunday Then
+        ElseIf CType(HtDbDateCal(strKey), DateTime).DayOfWeek = DayOfWeek.Sunday Then
             F_CalendarYotei.BeforeFntColor = colorFntHolDay
-            If CType(HtDbDateCal(strDay), DateTime) = Now.ToShortDateString Then
+            If CType(HtDbDateCal(strKey), DateTime) = Now.ToShortDateString Then
                 F_CalendarYotei.BeforeBkColor = colorBkHolToDay
             Else
                 F_CalendarYotei.BeforeBkColor = colorBkHolDay
             End If
         Else
             F_CalendarYotei.BeforeFntColor = colorFntDay
-            If CType(HtDbDateCal(strDay), DateTime) = Now.ToShortDateString Then
+            If CType(HtDbDateCal(strKey), DateTime) = Now.ToShortDateString Then
                 F_CalendarYotei.BeforeBkColor = colorBkToDay
             Else
                 F_CalendarYotei.BeforeBkColor = colorBkDay
@@ -136,7 +136,7 @@ Partial Public Class ScheduleForm
         End If
 
         ' TodayFlg uses the same midnight comparison as the colour choice above.
-        If CType(HtDbDateCal(strDay), DateTime) = Now.ToShortDateString Then
+        If CType(HtDbDateCal(strKey), DateTime) = Now.ToShortDateString Then
             F_CalendarYotei.TodayFlg = True
         Else
             F_CalendarYotei.TodayFlg = False

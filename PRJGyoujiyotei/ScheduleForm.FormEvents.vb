@@ -260,19 +260,19 @@ Partial Public Class ScheduleForm
 
         '本日の日付にフォーカスを設定
         If FocusTextbox = True Then
-            Dim KeyNengappi As String
+            Dim strKey As String
 
             If True = rdoCal.Checked Then
 
-                For Each KeyNengappi In HtDbDateCal.Keys
+                For Each strKey In HtDbDateCal.Keys
                     ' Keys are cell suffixes of the form "row_col", matching the txtDayC/pnlDayC
                     ' names. Today is highlighted only if its date is one of the cells in
                     ' HtDbDateCal.
-                    If CDate(HtDbDateCal(KeyNengappi)).ToShortDateString = Now.ToShortDateString Then
+                    If CDate(HtDbDateCal(strKey)).ToShortDateString = Now.ToShortDateString Then
                         ' Find(...)(0) requires a control with exactly this name to exist. An
                         ' empty result throws here.
-                        CType(Me.pnlCalendar.Controls.Find("txtDayC" & KeyNengappi, True)(0), ComControl.ComEdit).Focus()
-                        CType(Me.pnlCalendar.Controls.Find("pnlDayC" & KeyNengappi, True)(0), Panel).BackColor = Color.FromArgb(245, 150, 0)
+                        CType(Me.pnlCalendar.Controls.Find("txtDayC" & strKey, True)(0), ComControl.ComEdit).Focus()
+                        CType(Me.pnlCalendar.Controls.Find("pnlDayC" & strKey, True)(0), Panel).BackColor = Color.FromArgb(245, 150, 0)
 
                     End If
                 Next
@@ -445,16 +445,16 @@ Partial Public Class ScheduleForm
 
             Select Case True
                 Case rdoCal.Checked
-                    Dim Sengetu As String
+                    Dim strKey As String
 
-                    For Each Sengetu In HtDbDateCal.Keys
+                    For Each strKey In HtDbDateCal.Keys
 
-                        Dim myDay As Date = CDate(HtDbDateCal(Sengetu))
+                        Dim myDay As Date = CDate(HtDbDateCal(strKey))
 
                         If myDay.ToShortDateString = Now.ToShortDateString Then
 
-                            CType(Me.pnlCalendar.Controls.Find("txtDayC" & Sengetu, True)(0), ComControl.ComEdit).Focus()
-                            CType(Me.pnlCalendar.Controls.Find("pnlDayC" & Sengetu, True)(0), Panel).BackColor = Color.FromArgb(245, 150, 0)
+                            CType(Me.pnlCalendar.Controls.Find("txtDayC" & strKey, True)(0), ComControl.ComEdit).Focus()
+                            CType(Me.pnlCalendar.Controls.Find("pnlDayC" & strKey, True)(0), Panel).BackColor = Color.FromArgb(245, 150, 0)
 
                         End If
                     Next
@@ -656,11 +656,11 @@ Partial Public Class ScheduleForm
                         txtDayC6_6.GotFocus, txtDayC6_7.GotFocus
 
 
-        Dim X As String
+        Dim strKey As String
 
         ' The sender's name minus "txtDayC" leaves the "row_col" suffix shared by the matching
         ' panel.
-        X = Replace(CType(sender, ComControl.ComEdit).Name, "txtDayC", "")
+        strKey = Replace(CType(sender, ComControl.ComEdit).Name, "txtDayC", "")
 
         Dim iX As Integer
         Dim iY As Integer
@@ -673,7 +673,7 @@ Partial Public Class ScheduleForm
             Next
         Next
 
-        CType(Me.pnlCalendar.Controls.Find("pnlDayC" & X, True)(0), Panel).BackColor = Color.FromArgb(245, 150, 0)
+        CType(Me.pnlCalendar.Controls.Find("pnlDayC" & strKey, True)(0), Panel).BackColor = Color.FromArgb(245, 150, 0)
 
     End Sub
 

@@ -130,10 +130,10 @@ Partial Public Class ScheduleForm
                         ' Every cell is checked, so today's cell gets focus and the orange
                         ' background wherever it falls in the six weeks.
                         For Each key As String In HtDbDateCal.Keys
-                            Dim strDate As Date
-                            strDate = HtDbDateCal.Item(key)
+                            Dim dtDate As Date
+                            dtDate = HtDbDateCal.Item(key)
 
-                            If strDate.ToShortDateString = Now.ToShortDateString Then
+                            If dtDate.ToShortDateString = Now.ToShortDateString Then
                                 CType(pnlCalendar.Controls.Find("txtDayC" & key, True)(0), ComEdit).Focus()
 
                                 CType(pnlCalendar.Controls.Find("pnlDayC" & key, True)(0), Panel).BackColor = Color.FromArgb(245, 150, 0)
