@@ -11,7 +11,7 @@ Partial Public Class ScheduleForm
 
 #End Region
 
-#Region "議事録関連処理"
+#Region "行事予定関連処理"
     Private Sub subSetDayWeek(dtStartDate As DateTime)
         Dim lblDay As Label = Nothing
         Dim lblWd As Label = Nothing
@@ -95,9 +95,6 @@ Partial Public Class ScheduleForm
         Next
 
         ''一覧表示
-        lblWd = Nothing
-        chkDay = Nothing
-        enableFlg = False
         For intColCnt = 1 To 31
             lblDay = directCast(pnlList.Controls.Find("lblDay" & intColCnt, True)(0), Label)
             lblWd = directCast(pnlList.Controls.Find("lblWd" & intColCnt, True)(0), Label)
@@ -161,9 +158,6 @@ Partial Public Class ScheduleForm
         Dim lblDay As Label = Nothing
         Dim lblWd As Label = Nothing
         Dim txtDay As ComControl.ComEdit = Nothing
-
-        chkDayHoliday = Nothing
-        lblWd = Nothing
 
         Dim dtTempDate As New DateTime
         Dim dtEndDate As DateTime
@@ -270,7 +264,6 @@ Partial Public Class ScheduleForm
                 Next
             End If
         ElseIf rdoList.Checked Then
-            strDay = "" '月の開始日付(s)
             intDayShift = _Sectmonth
             ' The school year (G_Nendo) starts in April, so months 1 to 3 belong to the next
             ' calendar year. With G_Nendo 2024, month 2 gives "202502" and month 5 gives "202405".
@@ -306,22 +299,21 @@ Partial Public Class ScheduleForm
     End Sub
 
     Private Sub subSetList(intOptCal As OptCal)
-        Dim strKey3 As String
+        Dim strKey As String
         Dim strDay As String
         Dim intDayShift As Integer
 
         Select Case intOptCal
             Case OptCal.Cal
-                For Each strKey3 In HtDbDateCal.Keys
+                For Each strKey In HtDbDateCal.Keys
                     ' Every one of the 42 cells is passed, including leading and trailing days of
                     ' the neighbouring months, with the label Tag as the holiday flag.
-                    subLstUpd_YOTEI(HtDbDateCal.Item(strKey3).ToString, directCast(pnlCalendar.Controls.Find("lblDayC" & strKey3, True)(0), Label).Tag, directCast(pnlCalendar.Controls.Find("txtDayC" & strKey3, True)(0), ComControl.ComEdit).Text)
+                    subLstUpd_YOTEI(HtDbDateCal.Item(strKey).ToString, directCast(pnlCalendar.Controls.Find("lblDayC" & strKey, True)(0), Label).Tag, directCast(pnlCalendar.Controls.Find("txtDayC" & strKey, True)(0), ComControl.ComEdit).Text)
                 Next
 
             Case OptCal.List
                 Dim intDay As Integer
 
-                strDay = "" '月の開始日付(s)
                 intDayShift = _Sectmonth
                 ' This builds the same year rule as the list display but keeps the slashes,
                 ' because subLstUpd_YOTEI needs them for IsDate and removes them itself. Day 31 of
@@ -354,7 +346,7 @@ Partial Public Class ScheduleForm
         Dim updFlg As Boolean = False
         ' An empty TeacherId means no stored record was found, so a new one is filled in.
         If TC_YOTEI.TeacherId = "" Then
-            TC_YOTEI.TeacherId = G_TeacherId.ToString
+            TC_YOTEI.TeacherId = G_TeacherId
             TC_YOTEI.Nendo = clsUtil.gfncNullDefInt(G_Nendo.ToString)
             TC_YOTEI.datDate = datDate
 
@@ -389,8 +381,9 @@ Partial Public Class ScheduleForm
     End Sub
 
     Private Sub subPrintExcelExec(ByVal mode As Integer)
-        ' Only mode 0 checks for a usable printer first. Other modes go straight to the dialog.
-        If mode = 0 Then
+        ' Only the print mode checks for a usable printer first. Other modes go straight to the
+        ' dialog.
+        If mode = clsCommon.FORM_MODE.OUTPUT_PRINT Then
             Using p As New Drawing.Printing.PrintDocument
                 If p.PrinterSettings Is Nothing Then
                     MS.clsMsg.ShowMessage(Me, MS.clsMsg.メッセージID.印刷指定エラーInfo)
@@ -412,11 +405,10 @@ Partial Public Class ScheduleForm
             fwhere.SectMonth = _Sectmonth
             Select Case True
                 Case rdoCal.Checked
-                    ' MonthCal is 1 for calendar and 2 for list. If neither option is checked, it
-                    ' is left unset.
-                    fwhere.MonthCal = 1
+                    ' If neither option is checked, MonthCal is left unset.
+                    fwhere.MonthCal = clsCommon.MONTH_CAL.CALENDAR
                 Case rdoList.Checked
-                    fwhere.MonthCal = 2
+                    fwhere.MonthCal = clsCommon.MONTH_CAL.LIST
             End Select
 
             fwhere.CalFirstDate = _strFirstDate
@@ -442,9 +434,9 @@ Partial Public Class ScheduleForm
                 Dim TC_PRINT_DEFAULT As ComTeacher.TC_PRINT_DEFAULT = G_TC.L_TC_PRINT_DEFAULT.FindData(System.Reflection.MethodBase.GetCurrentMethod().DeclaringType.Name)
                 Select Case True
                     Case rdoCal.Checked
-                        TC_PRINT_DEFAULT.S01 = 1
+                        TC_PRINT_DEFAULT.S01 = OptCal.Cal
                     Case rdoList.Checked
-                        TC_PRINT_DEFAULT.S01 = 2
+                        TC_PRINT_DEFAULT.S01 = OptCal.List
                 End Select
                 ' An empty Title means no print-default row exists yet for this teacher.
                 If TC_PRINT_DEFAULT.Title = String.Empty Then
@@ -459,9 +451,9 @@ Partial Public Class ScheduleForm
                 With G_TC.D_TC_INFO
                     Select Case True
                         Case rdoOpen.Checked
-                            .OpenFlg = 1
+                            .OpenFlg = OptOpenFlg.Open
                         Case rdoClose.Checked
-                            .OpenFlg = 0
+                            .OpenFlg = OptOpenFlg.Close
                     End Select
                 End With
                 G_TC.D_TC_INFO.updateM_SENSEI(G_DB)

@@ -44,7 +44,7 @@ Partial Public Class ScheduleForm
         Dim iMonth As Integer
         ' The name suffix, such as "2_4" from txtDayC2_4, is the key into HtDbDateCal. It also
         ' finds the matching lblDayC and txtDayC.
-        Dim strDay As String = Replace(CType(sender, ComControl.ComEdit).Name, "txtDayC", "")
+        Dim strKey As String = Replace(CType(sender, ComControl.ComEdit).Name, "txtDayC", "")
         Dim strWeek As String = ""
         Dim txtDayC As ComControl.ComEdit = Nothing
 
@@ -55,7 +55,7 @@ Partial Public Class ScheduleForm
         End If
         '***  2015/03/26   ^^^
 
-        Day = HtDbDateCal(strDay)
+        Day = HtDbDateCal(strKey)
 
         Select Case Day.DayOfWeek
             Case DayOfWeek.Monday
@@ -76,19 +76,17 @@ Partial Public Class ScheduleForm
 
 
         ' Find returns an empty array when no control has that name, and indexing it then throws.
-        lblDayC = CType(pnlCalendar.Controls.Find("lblDayC" + strDay, True)(0), Label)
-        txtDayC = CType(pnlCalendar.Controls.Find("txtDayC" + strDay, True)(0), ComControl.ComEdit)
+        lblDayC = CType(pnlCalendar.Controls.Find("lblDayC" + strKey, True)(0), Label)
+        txtDayC = CType(pnlCalendar.Controls.Find("txtDayC" + strKey, True)(0), ComControl.ComEdit)
 
         With F_CalendarYotei
-            .Day = CDate(HtDbDateCal(strDay)).ToString("M/d") + strWeek
+            .Day = CDate(HtDbDateCal(strKey)).ToString("M/d") + strWeek
             ' A label Tag of 1 marks the day as a holiday.
             .Hol = IIf(lblDayC.Tag = 1, True, False)
             .Yotei = txtDayC.Text
-            .strCtlKey = strDay
+            .strCtlKey = strKey
         End With
         '行事予定（対象外月 追加）
-        Cal_Month = Nothing
-        EndOf_Month = Nothing
         ' Month 1 to 12 currently shown.
         iMonth = _Sectmonth
         ' Months 1 to 3 belong to the following calendar year of the school year G_Nendo. With
@@ -104,7 +102,7 @@ Partial Public Class ScheduleForm
         EndOf_Month = Cal_Month.AddMonths(1).AddDays(-1)
         ' Grid cells can show days from the months before and after. OutFlg marks any date outside
         ' the selected month.
-        If CDate(HtDbDateCal(strDay)) >= Cal_Month And CDate(HtDbDateCal(strDay)) <= EndOf_Month Then
+        If CDate(HtDbDateCal(strKey)) >= Cal_Month And CDate(HtDbDateCal(strKey)) <= EndOf_Month Then
             F_CalendarYotei.OutFlg = False
         Else
             F_CalendarYotei.OutFlg = True
@@ -112,25 +110,25 @@ Partial Public Class ScheduleForm
 
         ' Saturday and Sunday get their own text colour. Each weekday group also has a separate
         ' background for today.
-        If CType(HtDbDateCal(strDay), DateTime).DayOfWeek = DayOfWeek.Saturday Then
+        If CType(HtDbDateCal(strKey), DateTime).DayOfWeek = DayOfWeek.Saturday Then
             F_CalendarYotei.BeforeFntColor = colorFntSatDay
             ' Now.ToShortDateString is converted back to a midnight date. The match therefore
             ' holds only when the stored date carries no time of day.
-            If CType(HtDbDateCal(strDay), DateTime) = Now.ToShortDateString Then
+            If CType(HtDbDateCal(strKey), DateTime) = Now.ToShortDateString Then
                 F_CalendarYotei.BeforeBkColor = colorBkSatToDay
             Else
                 F_CalendarYotei.BeforeBkColor = colorBkSatDay
             End If
-        ElseIf CType(HtDbDateCal(strDay), DateTime).DayOfWeek = DayOfWeek.Sunday Then
+        ElseIf CType(HtDbDateCal(strKey), DateTime).DayOfWeek = DayOfWeek.Sunday Then
             F_CalendarYotei.BeforeFntColor = colorFntHolDay
-            If CType(HtDbDateCal(strDay), DateTime) = Now.ToShortDateString Then
+            If CType(HtDbDateCal(strKey), DateTime) = Now.ToShortDateString Then
                 F_CalendarYotei.BeforeBkColor = colorBkHolToDay
             Else
                 F_CalendarYotei.BeforeBkColor = colorBkHolDay
             End If
         Else
             F_CalendarYotei.BeforeFntColor = colorFntDay
-            If CType(HtDbDateCal(strDay), DateTime) = Now.ToShortDateString Then
+            If CType(HtDbDateCal(strKey), DateTime) = Now.ToShortDateString Then
                 F_CalendarYotei.BeforeBkColor = colorBkToDay
             Else
                 F_CalendarYotei.BeforeBkColor = colorBkDay
@@ -138,7 +136,7 @@ Partial Public Class ScheduleForm
         End If
 
         ' TodayFlg uses the same midnight comparison as the colour choice above.
-        If CType(HtDbDateCal(strDay), DateTime) = Now.ToShortDateString Then
+        If CType(HtDbDateCal(strKey), DateTime) = Now.ToShortDateString Then
             F_CalendarYotei.TodayFlg = True
         Else
             F_CalendarYotei.TodayFlg = False
@@ -161,7 +159,7 @@ Partial Public Class ScheduleForm
     ''' <summary>
     ''' テキストボックスマウスボタンダウン
     ''' </summary>
-    Private Sub SubjectMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtDay31.MouseDown, txtDay30.MouseDown, txtDay29.MouseDown, txtDay28.MouseDown, txtDay27.MouseDown, txtDay26.MouseDown, txtDay25.MouseDown, txtDay24.MouseDown, txtDay23.MouseDown, txtDay22.MouseDown, txtDay21.MouseDown, txtDay20.MouseDown, txtDay19.MouseDown, txtDay18.MouseDown, txtDay17.MouseDown, txtDay16.MouseDown, txtDay15.MouseDown, txtDay14.MouseDown, txtDay13.MouseDown, txtDay12.MouseDown, txtDay11.MouseDown, txtDay10.MouseDown, txtDay9.MouseDown, txtDay8.MouseDown, txtDay7.MouseDown, txtDay6.MouseDown, txtDay5.MouseDown, txtDay4.MouseDown, txtDay3.MouseDown, txtDay2.MouseDown, txtDay1.MouseDown
+    Private Sub txtDay_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtDay31.MouseDown, txtDay30.MouseDown, txtDay29.MouseDown, txtDay28.MouseDown, txtDay27.MouseDown, txtDay26.MouseDown, txtDay25.MouseDown, txtDay24.MouseDown, txtDay23.MouseDown, txtDay22.MouseDown, txtDay21.MouseDown, txtDay20.MouseDown, txtDay19.MouseDown, txtDay18.MouseDown, txtDay17.MouseDown, txtDay16.MouseDown, txtDay15.MouseDown, txtDay14.MouseDown, txtDay13.MouseDown, txtDay12.MouseDown, txtDay11.MouseDown, txtDay10.MouseDown, txtDay9.MouseDown, txtDay8.MouseDown, txtDay7.MouseDown, txtDay6.MouseDown, txtDay5.MouseDown, txtDay4.MouseDown, txtDay3.MouseDown, txtDay2.MouseDown, txtDay1.MouseDown
         Dim txtDay As ComControl.ComEdit
 
         '***  2015/03/26   vvv****

@@ -245,7 +245,7 @@ Partial Public Class ScheduleForm
     ''' <summary>
     ''' 画面表示時のイベント
     ''' </summary>
-    Private Sub F_Gyoujiyotei_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub ScheduleForm_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
         Dim FocusTextbox As Boolean
 
@@ -260,19 +260,19 @@ Partial Public Class ScheduleForm
 
         '本日の日付にフォーカスを設定
         If FocusTextbox = True Then
-            Dim KeyNengappi As String
+            Dim strKey As String
 
             If True = rdoCal.Checked Then
 
-                For Each KeyNengappi In HtDbDateCal.Keys
+                For Each strKey In HtDbDateCal.Keys
                     ' Keys are cell suffixes of the form "row_col", matching the txtDayC/pnlDayC
                     ' names. Today is highlighted only if its date is one of the cells in
                     ' HtDbDateCal.
-                    If CDate(HtDbDateCal(KeyNengappi)).ToShortDateString = Now.ToShortDateString Then
+                    If CDate(HtDbDateCal(strKey)).ToShortDateString = Now.ToShortDateString Then
                         ' Find(...)(0) requires a control with exactly this name to exist. An
                         ' empty result throws here.
-                        CType(Me.pnlCalendar.Controls.Find("txtDayC" & KeyNengappi, True)(0), ComControl.ComEdit).Focus()
-                        CType(Me.pnlCalendar.Controls.Find("pnlDayC" & KeyNengappi, True)(0), Panel).BackColor = Color.FromArgb(245, 150, 0)
+                        CType(Me.pnlCalendar.Controls.Find("txtDayC" & strKey, True)(0), ComControl.ComEdit).Focus()
+                        CType(Me.pnlCalendar.Controls.Find("pnlDayC" & strKey, True)(0), Panel).BackColor = Color.FromArgb(245, 150, 0)
 
                     End If
                 Next
@@ -327,8 +327,8 @@ Partial Public Class ScheduleForm
     Private Sub rdoCalList_Click(sender As Object, e As EventArgs) Handles rdoList.Click, rdoCal.Click
         Try
             '同じボタンを押した場合は処理を抜ける
-            If True = CBool(If(rdoCal.Checked AndAlso _SectOptCal = OptCal.Cal, True, False)) Then Exit Sub
-            If True = CBool(If(rdoList.Checked AndAlso _SectOptCal = OptCal.List, True, False)) Then Exit Sub
+            If rdoCal.Checked AndAlso _SectOptCal = OptCal.Cal Then Exit Sub
+            If rdoList.Checked AndAlso _SectOptCal = OptCal.List Then Exit Sub
 
             Select Case True
                 Case rdoCal.Checked
@@ -354,7 +354,7 @@ Partial Public Class ScheduleForm
             '取消・再実行情報の制御
             Call AllClearUndoRedo()
 
-            Dim SetDate As DateTime = Nothing
+            Dim SetDate As DateTime
             Select Case _Sectmonth
                 Case 1 To 3
                     ' Months 1 to 3 belong to the following calendar year of fiscal year G_Nendo.
@@ -420,7 +420,7 @@ Partial Public Class ScheduleForm
 
             cmbMonth.SelectedValue = _Sectmonth
 
-            Dim SetDate As DateTime = Nothing
+            Dim SetDate As DateTime
             Select Case _Sectmonth
                 Case 1 To 3
                     SetDate = (clsGlobal.G_Nendo + 1) & "/" & _Sectmonth.ToString.PadLeft(2, "0"c) & "/01"
@@ -445,16 +445,16 @@ Partial Public Class ScheduleForm
 
             Select Case True
                 Case rdoCal.Checked
-                    Dim Sengetu As String
+                    Dim strKey As String
 
-                    For Each Sengetu In HtDbDateCal.Keys
+                    For Each strKey In HtDbDateCal.Keys
 
-                        Dim myDay As Date = CDate(HtDbDateCal(Sengetu))
+                        Dim myDay As Date = CDate(HtDbDateCal(strKey))
 
                         If myDay.ToShortDateString = Now.ToShortDateString Then
 
-                            CType(Me.pnlCalendar.Controls.Find("txtDayC" & Sengetu, True)(0), ComControl.ComEdit).Focus()
-                            CType(Me.pnlCalendar.Controls.Find("pnlDayC" & Sengetu, True)(0), Panel).BackColor = Color.FromArgb(245, 150, 0)
+                            CType(Me.pnlCalendar.Controls.Find("txtDayC" & strKey, True)(0), ComControl.ComEdit).Focus()
+                            CType(Me.pnlCalendar.Controls.Find("pnlDayC" & strKey, True)(0), Panel).BackColor = Color.FromArgb(245, 150, 0)
 
                         End If
                     Next
@@ -571,7 +571,7 @@ Partial Public Class ScheduleForm
                 '取消・再実行情報の制御
                 Call Me.AllClearUndoRedo()
 
-                Dim SetDate As DateTime = Nothing
+                Dim SetDate As DateTime
                 Select Case _Sectmonth
                     Case 1 To 3
                         SetDate = (clsGlobal.G_Nendo + 1) & "/" & _Sectmonth.ToString.PadLeft(2, "0"c) & "/01"
@@ -596,8 +596,7 @@ Partial Public Class ScheduleForm
             Me.F_CalendarYotei.Dispose()
             Me.F_CalendarYotei = Nothing
         End If
-        ' 0 selects the print preview path of subPrintExcelExec; the Excel button passes 1.
-        Call subPrintExcelExec(0)
+        Call subPrintExcelExec(ComShare.clsCommon.FORM_MODE.OUTPUT_PRINT)
     End Sub
 
     'Excel出力時（閉じるボタン以外の動作）
@@ -608,7 +607,7 @@ Partial Public Class ScheduleForm
             Me.F_CalendarYotei.Dispose()
             Me.F_CalendarYotei = Nothing
         End If
-        Call subPrintExcelExec(1)
+        Call subPrintExcelExec(ComShare.clsCommon.FORM_MODE.OUTPUT_EXCEL)
     End Sub
 
     ''' <summary>
@@ -643,7 +642,7 @@ Partial Public Class ScheduleForm
     ''' <summary>
     ''' テキストにフォーカスが合った時にその周りのカレンダーの色を変える
     ''' </summary>
-    Private Sub txtDay_GotFocus(sender As Object, e As EventArgs) Handles txtDayC1_1.GotFocus, txtDayC1_2.GotFocus, txtDayC1_3.GotFocus, _
+    Private Sub txtDayC_GotFocus(sender As Object, e As EventArgs) Handles txtDayC1_1.GotFocus, txtDayC1_2.GotFocus, txtDayC1_3.GotFocus, _
                         txtDayC1_4.GotFocus, txtDayC1_5.GotFocus, txtDayC1_6.GotFocus, txtDayC1_7.GotFocus, _
                         txtDayC2_1.GotFocus, txtDayC2_2.GotFocus, txtDayC2_3.GotFocus, txtDayC2_4.GotFocus, txtDayC2_5.GotFocus, _
                         txtDayC2_6.GotFocus, txtDayC2_7.GotFocus, _
@@ -657,11 +656,11 @@ Partial Public Class ScheduleForm
                         txtDayC6_6.GotFocus, txtDayC6_7.GotFocus
 
 
-        Dim X As String
+        Dim strKey As String
 
         ' The sender's name minus "txtDayC" leaves the "row_col" suffix shared by the matching
         ' panel.
-        X = Replace(CType(sender, ComControl.ComEdit).Name, "txtDayC", "")
+        strKey = Replace(CType(sender, ComControl.ComEdit).Name, "txtDayC", "")
 
         Dim iX As Integer
         Dim iY As Integer
@@ -674,7 +673,7 @@ Partial Public Class ScheduleForm
             Next
         Next
 
-        CType(Me.pnlCalendar.Controls.Find("pnlDayC" & X, True)(0), Panel).BackColor = Color.FromArgb(245, 150, 0)
+        CType(Me.pnlCalendar.Controls.Find("pnlDayC" & strKey, True)(0), Panel).BackColor = Color.FromArgb(245, 150, 0)
 
     End Sub
 
