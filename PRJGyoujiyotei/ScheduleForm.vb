@@ -52,34 +52,11 @@ Partial Public Class ScheduleForm
     Friend WithEvents rdoClose As ComControl.ComRadioButton
     Friend WithEvents rdoOpen As ComControl.ComRadioButton
 
-    '初期処理完了フラグ
-    '初期表示月
-    '今月
-
     'メニュー制御用に月単位のカレンダー内容をINデックスキーにもつテーブル
     Private HtDbDateCal As Hashtable
 
-    '一覧で選択されている月のテーブル添え字
-    '一覧クリック時のクリック日
-    '一覧/カレンダー選択制御(0:一覧 1:カレンダー)
-    '週先頭日
-    '週終了日
-    'カレンダーの6週目のラベルが表示されているかを表す
-
     '行事予定スタンダードのフォーム
     Private F_CalendarYotei As F_CalendarYotei
-
-    '非選択月日付の色
-    '通常月日付の色
-    '土曜日付の色
-    '祝祭日の色
-    '非選択月日付の背景色
-    '通常月日付の背景色
-    '土曜日付の背景色
-    '祝祭日の背景色
-    '当日の背景色
-    '当日でかつ土曜日の場合の背景色
-    '当日でかつ祝祭日の場合の背景色
 
     '行事の登録方法(1:クローズ 2:オープン)
 End Class
